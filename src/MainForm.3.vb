@@ -1,0 +1,521 @@
+Option Strict Off
+Option Explicit On
+Partial Friend Class MainForm
+    Inherits System.Windows.Forms.Form
+
+    Public Sub ShowBar(ByRef lev As Double, ByRef p As Integer)
+        Dim i As Object
+        Dim s As String
+        Dim htmp As Integer
+
+        ' lev is the finished fraction, 0 to 1. The Integer conversion rounds half to even, e.g.
+        ' 0.3 gives 5.7, so 6 filled and 13 empty cells; 0.5 gives 9.5, so 10 filled. Above 1 the
+        ' bar grows past 19 cells.
+        htmp = lev * 19
+
+        s = ""
+
+        For i = 1 To htmp Step 1
+            s = s & "■"
+        Next i
+        For i = htmp + 1 To 19 Step 1
+            s = s & "□"
+        Next i
+
+        BarLabel.Text = s
+        ' Shows e.g. "30% P12" for lev 0.3 and page 12.
+        BarLabel2.Text = (lev * 100).ToString("0") & "% P" & p.ToString("0")
+        ' Refresh paints at once instead of waiting for the message loop.
+        BarLabel.Refresh()
+        BarLabel2.Refresh()
+
+    End Sub
+
+    ''' <summary>
+    ''' Crop mark controls are usable only while UseTomboCheck is checked.
+    ''' </summary>
+    Public Sub SetTomboCheck()
+        If UseTomboCheck.CheckState = System.Windows.Forms.CheckState.Checked Then
+            TomboCheck1.Enabled = True
+            TomboCheck2.Enabled = True
+            TomboCheck3.Enabled = True
+            TomboCombo1.Enabled = True
+            TomboCombo2.Enabled = True
+        Else
+            TomboCheck1.Enabled = False
+            TomboCheck2.Enabled = False
+            TomboCheck3.Enabled = False
+            TomboCombo1.Enabled = False
+            TomboCombo2.Enabled = False
+        End If
+    End Sub
+
+
+    Private Sub MainForm_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
+        Dim i As Integer
+        Dim tLastScan As Long
+        Dim Reg1 As Long
+        Dim Reg2 As Long
+        Dim a As String
+
+        CDir = System.IO.Path.GetDirectoryName(System.Reflection.Assembly.GetExecutingAssembly().Location) & "\"
+
+        ' When this file sits beside the executable, every registration and trial check is
+        ' skipped.
+        If FileExist(CDir & "donotrequirecode.ini") Then
+            GoTo FormLoadJMP
+        End If
+
+        ' Randomize reseeds from the timer, repeated (minute+1)*(second+1) times, from 1 to 3600,
+        ' e.g. 5*10 = 50 at minute 4, second 9.
+        For i = 1 To (Minute(TimeOfDay) + 1) * (Second(TimeOfDay) + 1) Step 1
+            Randomize()
+        Next i
+
+        ' The default "3" means this is the first run. Reg1 (1000 to 5999) and RD (today as an OA
+        ' date day number) are written once, then Init is set to "2" so they are never replaced.
+        i = GetSetting("autoindddeployment", "COMMON", "Init", "3")
+        If i = 3 Then
+            SaveSetting("autoindddeployment", "COMMON", "Reg1", Int(Rnd() * 5000 + 1000).ToString("0"))
+            SaveSetting("autoindddeployment", "COMMON", "RD", CLng(DateAdd(Microsoft.VisualBasic.DateInterval.Day, 0, Today).ToOADate()))
+            SaveSetting("autoindddeployment", "COMMON", "Init", "2")
+        End If
+        Reg1 = Val(GetSetting("autoindddeployment", "COMMON", "Reg1", "0"))
+        Reg2 = Val(GetSetting("autoindddeployment", "COMMON", "Reg2", "0"))
+
+        ' A Reg2 of exactly this value skips Ninsho and the system directory check.
+        If Reg2 = 4852153 Then
+            TestMode = False
+            GoTo FormLoadJMP
+        End If
+
+        If Ninsho(CInt(Reg1), CInt(Reg2)) = False Then
+            '正規に登録されていない場合
+            RegForm.ShowDialog()
+            If TestMode = True Then
+                ' Days since RD was written; a negative count or one over 14 ends the program.
+                tLastScan = CLng(DateAdd(Microsoft.VisualBasic.DateInterval.Day, 0, Today).ToOADate()) - CInt(Val(GetSetting("autoindddeployment", "COMMON", "RD", "0")))
+                If tLastScan < 0 Or tLastScan > 14 Then
+                    MsgBox("試用期限が過ぎました。ごめんなさい。", MsgBoxStyle.Exclamation, "エラー")
+                    End
+                End If
+            End If
+            GoTo FormLoadJMP
+        End If
+
+        TestMode = False
+
+        ' Reached only when Ninsho passed; the program then also requires this file in the system
+        ' directory.
+        a = GetSysDir() & "ado_id.dll"
+        If FileExist(a) = False Then
+            MsgBox("不正なコピーは行わないでください。このソフト開発は皆様から頂く開発費によって成り立っております。どうぞご送金のほどお願い申し上げます。", MsgBoxStyle.Exclamation, "送金のお願い")
+            End
+        End If
+
+FormLoadJMP:
+        ' Every path into the form load leaves TestMode False.
+        TestMode = False
+
+        PathText.Text = GetSetting("autoindddeployment", "COMMON", "PathText", "c:\")
+
+        If FileExist(CDir & "pathtext.txt") Then
+            ' File number 1 is fixed, so no other file may be open under that number here. Each
+            ' line becomes one entry in the folder list.
+            FileOpen(1, CDir & "pathtext.txt", OpenMode.Input, OpenAccess.Default, OpenShare.Default, -1)
+            Do Until EOF(1) = True
+                a = LineInput(1)
+                PathText.Items.Add((a))
+            Loop
+            FileClose(1)
+        End If
+        NameText.Text = GetSetting("autoindddeployment", "COMMON", "NameText", "")
+        KugiriText.Text = GetSetting("autoindddeployment", "COMMON", "KugiriText", "_ページ_")
+
+        KakuchoshiText.Text = GetSetting("autoindddeployment", "COMMON", "KakuchoshiText", ".tif")
+        XText.Text = GetSetting("autoindddeployment", "COMMON", "XText", "0")
+        YText.Text = GetSetting("autoindddeployment", "COMMON", "YText", "0")
+        X1Text.Text = GetSetting("autoindddeployment", "COMMON", "X1Text", "0")
+        Y1Text.Text = GetSetting("autoindddeployment", "COMMON", "Y1Text", "0")
+        KetaCombo.Items.Clear()
+        ' Text is set before the list is filled, so a saved value is kept even when it is not
+        ' among the items.
+        KetaCombo.Text = GetSetting("autoindddeployment", "COMMON", "KetaCombo", "2")
+        KetaCombo.Items.Add(("1"))
+        KetaCombo.Items.Add(("2"))
+        KetaCombo.Items.Add(("3"))
+        KetaCombo.Items.Add(("4"))
+        KetaCombo.Items.Add(("5"))
+        ' CShort throws if the stored value is not numeric; 0, 1 and 2 map to unchecked, checked
+        ' and indeterminate.
+        IgnoreNoPageCheck.CheckState = CShort(GetSetting("autoindddeployment", "COMMON", "IgnoreNoPageCheck", CStr(0)))
+
+        DaishiCombo.Items.Clear()
+        FromText.Text = GetSetting("autoindddeployment", "COMMON", "FromText", "1")
+        ToText.Text = GetSetting("autoindddeployment", "COMMON", "ToText", "100")
+        DaishiCombo.Text = GetSetting("autoindddeployment", "COMMON", "DaishiCombo", "A4縦")
+        DaishiCombo.Items.Add(("A2縦"))
+        DaishiCombo.Items.Add(("A2横"))
+        DaishiCombo.Items.Add(("A3縦"))
+        DaishiCombo.Items.Add(("A3横"))
+        DaishiCombo.Items.Add(("A4縦"))
+        DaishiCombo.Items.Add(("A4横"))
+        DaishiCombo.Items.Add(("A5縦"))
+        DaishiCombo.Items.Add(("A5横"))
+        DaishiCombo.Items.Add(("A6縦"))
+        DaishiCombo.Items.Add(("A6横"))
+        DaishiCombo.Items.Add(("B2縦"))
+        DaishiCombo.Items.Add(("B2横"))
+        DaishiCombo.Items.Add(("B3縦"))
+        DaishiCombo.Items.Add(("B3横"))
+        DaishiCombo.Items.Add(("B4縦"))
+        DaishiCombo.Items.Add(("B4横"))
+        DaishiCombo.Items.Add(("B5縦"))
+        DaishiCombo.Items.Add(("B5横"))
+        DaishiCombo.Items.Add(("B6縦"))
+        DaishiCombo.Items.Add(("B6横"))
+        DaishiCombo.Items.Add(("カスタム"))
+        PDFCropCombo.Items.Clear()
+        PDFCropCombo.Text = GetSetting("autoindddeployment", "COMMON", "PDFCropCombo", "メディア")
+        PDFCropCombo.Items.Add(("アート"))
+        PDFCropCombo.Items.Add(("トリミング"))
+        PDFCropCombo.Items.Add(("メディア"))
+        UnitCombo.Items.Clear()
+        UnitCombo.Text = GetSetting("autoindddeployment", "COMMON", "UnitCombo", "mm")
+        UnitCombo.Items.Add(("cm"))
+        UnitCombo.Items.Add(("mm"))
+        UnitCombo.Items.Add(("inch"))
+        UnitCombo.Items.Add(("pica"))
+        UnitCombo.Items.Add(("point"))
+        UnitCombo.Items.Add(("歯"))
+        WidthText.Text = GetSetting("autoindddeployment", "COMMON", "WidthText", "210")
+        HeightText.Text = GetSetting("autoindddeployment", "COMMON", "HeightText", "297")
+        MihirakiCheck.CheckState = CShort(GetSetting("autoindddeployment", "COMMON", "MihirakiCheck", CStr(0)))
+        BleedText.Text = GetSetting("autoindddeployment", "COMMON", "BleedText", "3")
+        TLText.Text = GetSetting("autoindddeployment", "COMMON", "TLText", "0")
+        TRText.Text = GetSetting("autoindddeployment", "COMMON", "TRText", "0")
+        TUText.Text = GetSetting("autoindddeployment", "COMMON", "TUText", "0")
+        TDText.Text = GetSetting("autoindddeployment", "COMMON", "TDText", "0")
+        TrimCheck.CheckState = CShort(GetSetting("autoindddeployment", "COMMON", "TrimCheck", CStr(0)))
+
+        ' Any nonzero stored value selects the second naming option.
+        If CDbl(GetSetting("autoindddeployment", "COMMON", "NameOption", CStr(0))) = 0 Then
+            NameOption(1).Checked = False
+            NameOption(0).Checked = True
+        Else
+            NameOption(0).Checked = False
+            NameOption(1).Checked = True
+        End If
+
+        ' Called after TrimCheck is restored so the trim fields' enabled state matches it.
+        Call CheckTrimCheck()
+
+        RotText1.Text = GetSetting("autoindddeployment", "COMMON", "RotText1", "0")
+        RotText2.Text = GetSetting("autoindddeployment", "COMMON", "RotText2", "0")
+
+        DupX.Text = GetSetting("autoindddeployment", "COMMON", "DupX", "0.025")
+        DupY.Text = GetSetting("autoindddeployment", "COMMON", "DupY", "0.025")
+        DupCheck.CheckState = CShort(GetSetting("autoindddeployment", "COMMON", "DupCheck", CStr(0)))
+        Call CheckDupCheck()
+
+        ' TypesOption defaults to the first option, DaishiOption to the second.
+        i = CInt(GetSetting("autoindddeployment", "COMMON", "TypesOption", CStr(0)))
+        If i = 0 Then
+            TypesOption(0).Checked = True
+        Else
+            TypesOption(1).Checked = True
+
+        End If
+
+        i = CInt(GetSetting("autoindddeployment", "COMMON", "DaishiOption", CStr(1)))
+        If i = 0 Then
+            DaishiOption(0).Checked = True
+        Else
+            DaishiOption(1).Checked = True
+        End If
+
+        PDFFileNameText.Text = GetSetting("autoindddeployment", "COMMON", "PDFFileNameText", "")
+        GoPDFCheck.CheckState = CShort(GetSetting("autoindddeployment", "COMMON", "GoPDFCheck", CStr(0)))
+        Call CheckPDFCheck()
+
+        PDFStdCombo.Items.Clear()
+        PDFStdCombo.Text = GetSetting("autoindddeployment", "COMMON", "PDFStdCombo", "PDF/X-1a:2001")
+        PDFStdCombo.Items.Add(("なし"))
+        PDFStdCombo.Items.Add(("PDF/X-1a:2001"))
+        PDFStdCombo.Items.Add(("PDF/X-1a:2003"))
+        PDFStdCombo.Items.Add(("PDF/X-3:2002"))
+        PDFStdCombo.Items.Add(("PDF/X-3:2003"))
+        PDFGokanCombo.Items.Clear()
+        PDFGokanCombo.Text = GetSetting("autoindddeployment", "COMMON", "PDFGokanCombo", "Acrobat4(PDF1.3)")
+        PDFGokanCombo.Items.Add(("Acrobat4(PDF1.3)"))
+        PDFGokanCombo.Items.Add(("Acrobat5(PDF1.4)"))
+        PDFGokanCombo.Items.Add(("Acrobat6(PDF1.5)"))
+        PDFGokanCombo.Items.Add(("Acrobat7(PDF1.6)"))
+        ColorSamplingCombo.Items.Clear()
+        ColorSamplingCombo.Text = GetSetting("autoindddeployment", "COMMON", "ColorSamplingCombo", "バイキュービックダウンサンプリング")
+        ColorSamplingCombo.Items.Add(("ダウンサンプリングなし"))
+        ColorSamplingCombo.Items.Add(("標準ダウンサンプリング"))
+        ColorSamplingCombo.Items.Add(("サブバイキュービックダウンサンプリング"))
+        ColorSamplingCombo.Items.Add(("バイキュービックダウンサンプリング"))
+        ColorGashitsuCombo.Items.Clear()
+        ColorGashitsuCombo.Text = GetSetting("autoindddeployment", "COMMON", "ColorGashitsuCombo", "最低")
+        ColorGashitsuCombo.Items.Add(("最低"))
+        ColorGashitsuCombo.Items.Add(("低解像度"))
+        ColorGashitsuCombo.Items.Add(("標準"))
+        ColorGashitsuCombo.Items.Add(("高解像度"))
+        ColorGashitsuCombo.Items.Add(("最高"))
+        ColorCompressCombo.Items.Clear()
+        ColorCompressCombo.Text = GetSetting("autoindddeployment", "COMMON", "ColorCompressCombo", "自動")
+        ColorCompressCombo.Items.Add(("なし"))
+        ColorCompressCombo.Items.Add(("自動"))
+        ColorCompressCombo.Items.Add(("JPEG"))
+        ColorCompressCombo.Items.Add(("ZIP"))
+        ColorDPIText.Text = GetSetting("autoindddeployment", "COMMON", "ColorDPIText", "300")
+        GraySamplingCombo.Items.Clear()
+        GraySamplingCombo.Text = GetSetting("autoindddeployment", "COMMON", "GraySamplingCombo", "バイキュービックダウンサンプリング")
+        GraySamplingCombo.Items.Add(("ダウンサンプリングなし"))
+        GraySamplingCombo.Items.Add(("標準ダウンサンプリング"))
+        GraySamplingCombo.Items.Add(("サブバイキュービックダウンサンプリング"))
+        GraySamplingCombo.Items.Add(("バイキュービックダウンサンプリング"))
+        GrayGashitsuCombo.Items.Clear()
+        GrayGashitsuCombo.Text = GetSetting("autoindddeployment", "COMMON", "GrayGashitsuCombo", "最低")
+        GrayGashitsuCombo.Items.Add(("最低"))
+        GrayGashitsuCombo.Items.Add(("低解像度"))
+        GrayGashitsuCombo.Items.Add(("標準"))
+        GrayGashitsuCombo.Items.Add(("高解像度"))
+        GrayGashitsuCombo.Items.Add(("最高"))
+        GrayCompressCombo.Items.Clear()
+        GrayCompressCombo.Text = GetSetting("autoindddeployment", "COMMON", "GrayCompressCombo", "自動")
+        GrayCompressCombo.Items.Add(("なし"))
+        GrayCompressCombo.Items.Add(("自動"))
+        GrayCompressCombo.Items.Add(("JPEG"))
+        GrayCompressCombo.Items.Add(("ZIP"))
+        GrayDPIText.Text = GetSetting("autoindddeployment", "COMMON", "GrayDPIText", "600")
+        MonoSamplingCombo.Items.Clear()
+        MonoSamplingCombo.Text = GetSetting("autoindddeployment", "COMMON", "MonoSamplingCombo", "バイキュービックダウンサンプリング")
+        MonoSamplingCombo.Items.Add(("ダウンサンプリングなし"))
+        MonoSamplingCombo.Items.Add(("標準ダウンサンプリング"))
+        MonoSamplingCombo.Items.Add(("サブバイキュービックダウンサンプリング"))
+        MonoSamplingCombo.Items.Add(("バイキュービックダウンサンプリング"))
+        MonoCompressCombo.Items.Clear()
+        MonoCompressCombo.Text = GetSetting("autoindddeployment", "COMMON", "MonoCompressCombo", "なし")
+        MonoCompressCombo.Items.Add(("なし"))
+        MonoCompressCombo.Items.Add(("CCITT GROUP3"))
+        MonoCompressCombo.Items.Add(("CCITT GROUP4"))
+        MonoCompressCombo.Items.Add(("ZIP"))
+        MonoCompressCombo.Items.Add(("RLE"))
+        MonoDPIText.Text = GetSetting("autoindddeployment", "COMMON", "MonoDPIText", "1200")
+
+        TextLineArtCheck.CheckState = CShort(GetSetting("autoindddeployment", "COMMON", "TextLineArtCheck", CStr(1)))
+        CropCheck.CheckState = CShort(GetSetting("autoindddeployment", "COMMON", "CropCheck", CStr(1)))
+        ThumbnailCheck.CheckState = CShort(GetSetting("autoindddeployment", "COMMON", "ThumbnailCheck", CStr(0)))
+        PageInformationCheck.CheckState = CShort(GetSetting("autoindddeployment", "COMMON", "PageInformationCheck", CStr(0)))
+
+        UseTomboCheck.CheckState = CShort(GetSetting("autoindddeployment", "COMMON", "UseTomboCheck", CStr(0)))
+        TomboCheck1.CheckState = CShort(GetSetting("autoindddeployment", "COMMON", "TomboCheck1", CStr(0)))
+        TomboCheck2.CheckState = CShort(GetSetting("autoindddeployment", "COMMON", "TomboCheck2", CStr(0)))
+        TomboCheck3.CheckState = CShort(GetSetting("autoindddeployment", "COMMON", "TomboCheck3", CStr(0)))
+
+        TomboCombo1.Items.Clear()
+        TomboCombo1.Text = GetSetting("autoindddeployment", "COMMON", "TomboCombo1", "丸付きセンター")
+        TomboCombo1.Items.Add(("西洋トンボ"))
+        TomboCombo1.Items.Add(("丸付きセンター"))
+        TomboCombo1.Items.Add(("丸なしセンター"))
+        TomboCombo2.Items.Clear()
+        TomboCombo2.Text = GetSetting("autoindddeployment", "COMMON", "TomboCombo2", "0.10mm")
+        TomboCombo2.Items.Add(("0.125pt"))
+        TomboCombo2.Items.Add(("0.25pt"))
+        TomboCombo2.Items.Add(("0.50pt"))
+        TomboCombo2.Items.Add(("0.05mm"))
+        TomboCombo2.Items.Add(("0.07mm"))
+        TomboCombo2.Items.Add(("0.10mm"))
+        TomboCombo2.Items.Add(("0.15mm"))
+        TomboCombo2.Items.Add(("0.20mm"))
+        TomboCombo2.Items.Add(("0.30mm"))
+
+        ' Called after all crop mark settings are restored so their enabled state matches
+        ' UseTomboCheck.
+        Call SetTomboCheck()
+
+        BarLabel.Visible = False
+        BarLabel2.Visible = False
+
+        ' The default centres the form on the primary screen, so Width and Height must already be
+        ' final here.
+        Left = CSng(GetSetting("autoindddeployment", "COMMON", "MeLeft", CStr((System.Windows.Forms.Screen.PrimaryScreen.Bounds.Width - Width) / 2)))
+        Top = CSng(GetSetting("autoindddeployment", "COMMON", "MeTop", CStr((System.Windows.Forms.Screen.PrimaryScreen.Bounds.Height - Height) / 2)))
+        VerLabel.Text = "V1.67"
+
+    End Sub
+
+    ''' <summary>
+    ''' Returns the full path of the file for page pg, built from the naming pattern or found by
+    ''' searching the folder.
+    ''' </summary>
+    Public Function GetFileName(ByRef pg As Integer) As String
+        Dim i As Object
+        Dim Ket As Integer
+
+        Dim A1 As String
+        Dim A2 As String
+        Dim tmp As String
+        Dim kugiri As String
+        Dim PathTXT As String
+
+        tmp = ""
+
+        PathTXT = Trim(PathText.Text)
+
+        ' PathTXT always ends with "\" so names can be appended directly.
+        If Strings.Right(PathTXT, 1) <> "\" Then
+            PathTXT = PathTXT & "\"
+        End If
+
+        A2 = Trim(KakuchoshiText.Text)
+
+        If NameOption(0).Checked = True Then
+
+            A1 = Trim(NameText.Text)
+
+            kugiri = Trim(KugiriText.Text)
+
+            Ket = Val(KetaCombo.Text)
+
+            ' The dot is added only for the pattern branch; the search below uses the extension as
+            ' typed.
+            If Strings.Left(A2, 1) <> "." Then
+                A2 = "." & A2
+            End If
+
+
+            If TypesOption(0).Checked = True Then
+
+                ' A single PDF holds every page, so pg does not change the name; ".pdf" is
+                ' appended unless the name already ends with it, in any case.
+                GetFileName = PathTXT & A1
+                If LCase(Strings.Right(GetFileName, 4)) <> ".pdf" Then
+                    GetFileName = GetFileName & ".pdf"
+                End If
+            Else
+
+                For i = 1 To Ket Step 1
+                    tmp = tmp & "0"
+                Next i
+                ' Each digit in KetaCombo adds one zero to the format, e.g. name "scan", separator
+                ' "_ページ_", 3 digits, pg 7, ".tif" gives "scan_ページ_007.tif". With 0 digits the
+                ' format is empty and the page number is not padded.
+                GetFileName = PathTXT & A1 & kugiri & pg.ToString(tmp) & A2
+            End If
+        Else
+            'ページナンバーを元にしてファイル名を導く
+            If TypesOption(0).Checked = True Then
+                A1 = Dir(PathTXT & "*.pdf", FileAttribute.Normal)
+            Else
+                A1 = Dir(PathTXT & "*" & A2, FileAttribute.Normal)
+            End If
+            GoTo Loop1CK
+
+Loop1SM:
+            If A1 = "" Then GoTo Loop1EX
+            A1 = Dir()
+Loop1CK:
+            ' Dir() continues the pattern from the last Dir call with arguments, so no other Dir
+            ' call may run inside this loop. Files come in file system order and the first name
+            ' whose leading number equals pg wins, e.g. "012scan.tif" matches pg 12. When the
+            ' listing runs out, A1 is "" and only the folder path is returned.
+            If Val(ReplaceSpace(Trim(A1), "X")) <> pg Then GoTo Loop1SM
+Loop1EX:
+
+            GetFileName = PathTXT & A1
+        End If
+    End Function
+
+    Private Sub TDText_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles TDText.Enter
+        ' Selects everything so typing replaces the old value.
+        TDText.SelectionStart = 0
+        TDText.SelectionLength = Len(TDText.Text)
+
+    End Sub
+
+    Private Sub TLText_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles TLText.Enter
+        TLText.SelectionStart = 0
+        TLText.SelectionLength = Len(TLText.Text)
+    End Sub
+
+    Private Sub TomboCombo1_KeyDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles TomboCombo1.KeyDown
+        Dim KeyCode As Short = eventArgs.KeyCode
+        Dim Shift As Short = eventArgs.KeyData \ &H10000
+
+        KeyCode = 0
+    End Sub
+
+    ''' <summary>
+    ''' Every typed character becomes Chr(0) and is marked handled, so the value can only be chosen
+    ''' from the list.
+    ''' </summary>
+    Private Sub TomboCombo1_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles TomboCombo1.KeyPress
+        Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
+
+        KeyAscii = 0
+        eventArgs.KeyChar = Chr(KeyAscii)
+        If KeyAscii = 0 Then
+            eventArgs.Handled = True
+        End If
+    End Sub
+
+    Private Sub TomboCombo2_KeyDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles TomboCombo2.KeyDown
+        Dim KeyCode As Short = eventArgs.KeyCode
+        Dim Shift As Short = eventArgs.KeyData \ &H10000
+
+        KeyCode = 0
+    End Sub
+
+    ''' <summary>
+    ''' Every typed character becomes Chr(0) and is marked handled, so the value can only be chosen
+    ''' from the list.
+    ''' </summary>
+    Private Sub TomboCombo2_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles TomboCombo2.KeyPress
+        Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
+
+        KeyAscii = 0
+        eventArgs.KeyChar = Chr(KeyAscii)
+        If KeyAscii = 0 Then
+            eventArgs.Handled = True
+        End If
+    End Sub
+
+    Private Sub ToText_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles ToText.TextChanged
+        ' Val gives 0 for empty or non-numeric text, so these also become "1". Setting Text raises
+        ' this event again, which then passes.
+        If Val(ToText.Text) <= 0 Then
+            ToText.Text = "1"
+        End If
+    End Sub
+
+    Private Sub ToText_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles ToText.Enter
+        ToText.SelectionStart = 0
+        ToText.SelectionLength = Len(ToText.Text)
+    End Sub
+
+    Private Sub TrimCheck_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles TrimCheck.CheckStateChanged
+        Call CheckTrimCheck()
+    End Sub
+
+    ''' <summary>
+    ''' Trim margin fields are usable only while TrimCheck is checked.
+    ''' </summary>
+    Public Sub CheckTrimCheck()
+        If TrimCheck.CheckState = System.Windows.Forms.CheckState.Checked Then
+            TLText.Enabled = True
+            TRText.Enabled = True
+            TUText.Enabled = True
+            TDText.Enabled = True
+        Else
+            TLText.Enabled = False
+            TRText.Enabled = False
+            TUText.Enabled = False
+            TDText.Enabled = False
+        End If
+    End Sub
+
+End Class
