@@ -111,4 +111,17 @@ Module MainModule
         End If
     End Function
     
+    ' Shows a folder chooser with Prompt as its description; returns the chosen folder, or "" when
+    ' the user cancels.
+    Public Function BrowseForFolder(ByVal hWnd As Integer, ByVal Prompt As String) As String
+        Using dialog As New FolderBrowserDialog
+            dialog.Description = Prompt
+            If dialog.ShowDialog() = DialogResult.OK Then
+                BrowseForFolder = dialog.SelectedPath
+            Else
+                BrowseForFolder = ""
+            End If
+        End Using
+    End Function
+    
 End Module
