@@ -312,8 +312,10 @@ Partial Friend Class MainForm
         SaveSetting("autoindddeployment", "COMMON", "GrayGashitsuCombo", GrayGashitsuCombo.Text)
         SaveSetting("autoindddeployment", "COMMON", "GrayCompressCombo", GrayCompressCombo.Text)
         SaveSetting("autoindddeployment", "COMMON", "GrayDPIText", GrayDPIText.Text)
+        SaveSetting("autoindddeployment", "COMMON", "MonoSamplingCombo", MonoSamplingCombo.Text)
         SaveSetting("autoindddeployment", "COMMON", "MonoCompressCombo", MonoCompressCombo.Text)
         SaveSetting("autoindddeployment", "COMMON", "MonoDPIText", MonoDPIText.Text)
+        SaveSetting("autoindddeployment", "COMMON", "TextLineArtCheck", TextLineArtCheck.CheckState)
         SaveSetting("autoindddeployment", "COMMON", "ThumbnailCheck", ThumbnailCheck.CheckState)
         SaveSetting("autoindddeployment", "COMMON", "CropCheck", CropCheck.CheckState)
         SaveSetting("autoindddeployment", "COMMON", "PageInformationCheck", PageInformationCheck.CheckState)
@@ -342,7 +344,7 @@ Partial Friend Class MainForm
         ' CDir is joined to the file name directly, so it must already end with a path separator.
         ' Output mode overwrites the file. Each history item goes on its own line in list order,
         ' and an empty list leaves an empty file.
-        FileOpen(1, CDir & "PathText.txt", OpenMode.Output)
+        FileOpen(1, CDir & "pathtext.txt", OpenMode.Output)
         For i = 1 To PathText.Items.Count
             PrintLine(1, PathText.Items(i - 1).ToString)
         Next i

@@ -36,7 +36,7 @@ Partial Friend Class RegForm
     Private Sub RegForm_FormClosing(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         Dim Cancel As Boolean = eventArgs.Cancel
         Dim UnloadMode As System.Windows.Forms.CloseReason = eventArgs.CloseReason
-        If UnloadMode = System.Windows.Forms.CloseReason.UserClosing Then
+        If UnloadMode = System.Windows.Forms.CloseReason.UserClosing And Not TestMode Then
             End
         End If
         eventArgs.Cancel = Cancel
@@ -89,6 +89,6 @@ Partial Friend Class RegForm
 	
 	Private Sub TestButton_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles TestButton.Click
 		TestMode = True
-		Me.Hide()
+		Me.Close()
 	End Sub
 End Class
