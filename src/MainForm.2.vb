@@ -589,7 +589,7 @@ Partial Friend Class MainForm
             If TextLineArtCheck.CheckState = System.Windows.Forms.CheckState.Checked Then
                 idApplication.PDFExportPreferences.CompressTextAndLineArt = True
             Else
-                idApplication.PDFExportPreferences.CompressTextAndLineArt = True
+                idApplication.PDFExportPreferences.CompressTextAndLineArt = False
             End If
 
             'トリミング設定
@@ -603,7 +603,7 @@ Partial Friend Class MainForm
             If ThumbnailCheck.CheckState = System.Windows.Forms.CheckState.Checked Then
                 idApplication.PDFExportPreferences.GenerateThumbnails = True
             Else
-                idApplication.PDFExportPreferences.GenerateThumbnails = True
+                idApplication.PDFExportPreferences.GenerateThumbnails = False
             End If
 
             '情報

@@ -2,6 +2,9 @@ Imports System.Reflection
 Imports System.Runtime.ExceptionServices
 Imports System.Threading
 
+' The windows of all tests share one display and libgdiplus: the tests run one at a time.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
 ''' <summary>Test helpers: each test's windows on a thread of their own, from a fresh user's settings.</summary>
 Friend Module Ui
     ''' <summary>
@@ -59,7 +62,7 @@ Friend Module Ui
     End Function
 
     Public Function PageCount(ByVal listing() As String) As Integer
-        Return listing.Count(Function(line) line.StartsWith("Page "))
+        Return listing.Count(Function(line) line Like "Page #*")
     End Function
 End Module
 
