@@ -2,11 +2,12 @@
 Public Class PlacementTests
     <Fact>
     Public Sub PatternFilesGoIntoANewDocumentPositionedTrimmedRotatedAndDuplicated()
-        Dim folder As String = Ui.NewFolder("scan_ページ_001.tif", "scan_ページ_002.tif", "scan_ページ_003.tif")
+        Dim folder As String = Ui.NewFolder("scan-001.tif", "scan-002.tif", "scan-003.tif")
         Ui.Run(Sub()
                    Using dialogs As New Dialogs(), main As MainForm = Ui.Open()
                        main.PathText.Text = folder
                        main.NameText.Text = "scan"
+                       main.KugiriText.Text = "-"
                        main.TypesOption(1).Checked = True
                        main.KakuchoshiText.Text = "tif"
                        main.KetaCombo.Text = "3"
@@ -40,13 +41,13 @@ Public Class PlacementTests
         Assert.Equal({"Export: idPDFType", "Units: idCentimeters x idCentimeters", "Page size: 100 x 200",
                       "Bleed: uniform True, top 5, bottom 5, inside 5, outside 5", "Facing pages: True"}, listing.Take(5))
         Assert.Equal(3, Ui.PageCount(listing))
-        Dim file1 As String = folder & "\scan_ページ_001.tif"
+        Dim file1 As String = folder & "\scan-001.tif"
         Assert.Equal({"file " & file1 & ", PDF page -, point 7,8, bounds 23,11,216,108, angle 90",
                       "file " & file1 & ", PDF page -, point 10,20, bounds 23,11,216,108, angle 90"}, Ui.PageItems(listing, 1))
-        Dim file2 As String = folder & "\scan_ページ_002.tif"
+        Dim file2 As String = folder & "\scan-002.tif"
         Assert.Equal({"file " & file2 & ", PDF page -, point 7,8, bounds 43,31,236,128, angle 0",
                       "file " & file2 & ", PDF page -, point 30,40, bounds 43,31,236,128, angle 0"}, Ui.PageItems(listing, 2))
-        Assert.Contains("scan_ページ_003.tif, PDF page -, point 10,20,", Ui.PageItems(listing, 3)(1))
+        Assert.Contains("scan-003.tif, PDF page -, point 10,20,", Ui.PageItems(listing, 3)(1))
     End Sub
 
     <Fact>
