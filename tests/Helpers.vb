@@ -1,7 +1,3 @@
-Imports System.Reflection
-Imports System.Runtime.ExceptionServices
-Imports System.Threading
-
 ' The windows of all tests share one display and libgdiplus: the tests run one at a time.
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
