@@ -7,7 +7,7 @@
 Public Class Application
     Private Shared ReadOnly openDocuments As New Documents()
     Friend Shared ReadOnly PlacePreferences As New PDFPlacePreferences()
-    Private Shared ReadOnly exportPreferences As New PDFExportPreferences()
+    Friend Shared ReadOnly ExportPreferences As New PDFExportPreferences()
 
     Public ReadOnly Property Documents As Documents
         Get
@@ -31,7 +31,7 @@ Public Class Application
 
     Public ReadOnly Property PDFExportPreferences As PDFExportPreferences
         Get
-            Return exportPreferences
+            Return ExportPreferences
         End Get
     End Property
 End Class

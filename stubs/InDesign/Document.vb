@@ -23,9 +23,8 @@ Public Class Document
                 lines.Add("  " & item.Describe())
             Next
         Next
-        Dim exportPreferences As PDFExportPreferences = New Application().PDFExportPreferences
         For Each setting As Reflection.PropertyInfo In GetType(PDFExportPreferences).GetProperties()
-            Dim value As Object = setting.GetValue(exportPreferences)
+            Dim value As Object = setting.GetValue(Application.ExportPreferences)
             If value IsNot Nothing Then lines.Add(setting.Name & ": " & value.ToString())
         Next
         File.WriteAllLines(fileName, lines)
