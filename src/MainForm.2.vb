@@ -165,10 +165,13 @@ Partial Friend Class MainForm
             Document.DocumentPreferences.DocumentBleedOutsideOrRightOffset = ToukaBleed
             Document.DocumentPreferences.DocumentBleedTopOffset = ToukaBleed
             ' The page size carries an explicit "mm" suffix because the sheet table above is in
-            ' millimetres. It stays in millimetres whatever UnitCombo chose. The bleed values
+            ' millimetres. It stays in millimetres whatever UnitCombo chose, and is read back in
+            ' the document's units, in which the trim bounds below are set. The bleed values
             ' above are bare numbers.
             Document.DocumentPreferences.PageHeight = ToukaHeight.ToString & "mm"
             Document.DocumentPreferences.PageWidth = ToukaWidth.ToString & "mm"
+            ToukaHeight = Document.DocumentPreferences.PageHeight
+            ToukaWidth = Document.DocumentPreferences.PageWidth
         Else
             ' This clears any error left from starting InDesign. Then the check below reacts only
             ' to reading the active document, which fails when no document is open.
@@ -178,7 +181,7 @@ Partial Friend Class MainForm
             'ページサイズの設定
             ToukaWidth = Document.DocumentPreferences.PageWidth
             ToukaHeight = Document.DocumentPreferences.PageHeight
-            If Err.Number > 0 Then
+            If Err.Number <> 0 Then
                 MsgBox("開かれているドキュメントがありません。", MsgBoxStyle.Exclamation, "InDesignエラー")
                 Exit Sub
             End If
@@ -332,7 +335,7 @@ Partial Friend Class MainForm
                 Else
                     Page.Place(haritsuk, New Object() {PPX2.ToString, PPY2.ToString})
                 End If
-                If Err.Number > 0 Then
+                If Err.Number <> 0 Then
                     MsgBox(Format(pageCounter, "") & "ページ目(" & haritsuk & ")が貼り込めません。", MsgBoxStyle.Exclamation, "エラー")
                     BarLabel.Visible = False
                     BarLabel2.Visible = False
@@ -433,7 +436,8 @@ Partial Friend Class MainForm
             BarLabel.Refresh()
             BarLabel2.Refresh()
             '範囲
-            idApplication.PDFExportPreferences.PageRange = Format(FromPage, "") & "-" & Format(ToPage, "")
+            ' The files were placed on document pages 1 to PostIndex - 1, whatever their numbers.
+            idApplication.PDFExportPreferences.PageRange = "1-" & Format(PostIndex - 1, "")
             'PDF標準
             Select Case PDFStdCombo.Text
                 Case "なし"
@@ -699,7 +703,11 @@ Partial Friend Class MainForm
                 Fname = Fname & ".pdf"
             End If
             'PDF書き出し
+            Err.Clear()
             idApplication.ActiveDocument.Export(InDesign.idExportFormat.idPDFType, CStr(Fname))
+            If Err.Number <> 0 Then
+                MsgBox("PDF(" & Fname & ")が書き出せません。", MsgBoxStyle.Exclamation, "PDFエラー")
+            End If
         End If
 
         BarLabel.Visible = False

@@ -408,10 +408,12 @@ Partial Friend Class MainForm
             ColorSamplingCombo.Enabled = False
             ColorDPIText.Enabled = False
             ColorGashitsuCombo.Enabled = False
+            ColorCompressCombo.Enabled = False
 
             GraySamplingCombo.Enabled = False
             GrayDPIText.Enabled = False
             GrayGashitsuCombo.Enabled = False
+            GrayCompressCombo.Enabled = False
 
             MonoSamplingCombo.Enabled = False
             MonoDPIText.Enabled = False
@@ -443,10 +445,12 @@ Partial Friend Class MainForm
             ColorSamplingCombo.Enabled = True
             ColorDPIText.Enabled = True
             ColorGashitsuCombo.Enabled = True
+            ColorCompressCombo.Enabled = True
 
             GraySamplingCombo.Enabled = True
             GrayDPIText.Enabled = True
             GrayGashitsuCombo.Enabled = True
+            GrayCompressCombo.Enabled = True
 
             MonoSamplingCombo.Enabled = True
             MonoDPIText.Enabled = True

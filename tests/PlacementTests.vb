@@ -38,15 +38,15 @@ Public Class PlacementTests
                    End Using
                End Sub)
         Dim listing() As String = Ui.Listing()
-        Assert.Equal({"Export: idPDFType", "Units: idCentimeters x idCentimeters", "Page size: 100 x 200",
+        Assert.Equal({"Export: idPDFType", "Units: idCentimeters x idCentimeters", "Page size: 10 x 20",
                       "Bleed: uniform True, top 5, bottom 5, inside 5, outside 5", "Facing pages: True"}, listing.Take(5))
         Assert.Equal(3, Ui.PageCount(listing))
         Dim file1 As String = folder & "\scan-001.tif"
-        Assert.Equal({"file " & file1 & ", PDF page -, point 7,8, bounds 23,11,216,108, angle 90",
-                      "file " & file1 & ", PDF page -, point 10,20, bounds 23,11,216,108, angle 90"}, Ui.PageItems(listing, 1))
+        Assert.Equal({"file " & file1 & ", PDF page -, point 7,8, bounds 23,11,36,18, angle 90",
+                      "file " & file1 & ", PDF page -, point 10,20, bounds 23,11,36,18, angle 90"}, Ui.PageItems(listing, 1))
         Dim file2 As String = folder & "\scan-002.tif"
-        Assert.Equal({"file " & file2 & ", PDF page -, point 7,8, bounds 43,31,236,128, angle 0",
-                      "file " & file2 & ", PDF page -, point 30,40, bounds 43,31,236,128, angle 0"}, Ui.PageItems(listing, 2))
+        Assert.Equal({"file " & file2 & ", PDF page -, point 7,8, bounds 43,31,56,38, angle 0",
+                      "file " & file2 & ", PDF page -, point 30,40, bounds 43,31,56,38, angle 0"}, Ui.PageItems(listing, 2))
         Assert.Contains("scan-003.tif, PDF page -, point 10,20,", Ui.PageItems(listing, 3)(1))
     End Sub
 
@@ -130,13 +130,14 @@ Public Class PlacementTests
 
     <Fact>
     Public Sub PdfExportListsTheChosenSettings()
-        Dim folder As String = Ui.NewFolder("p_ページ_01.tif", "p_ページ_02.tif")
+        Dim folder As String = Ui.NewFolder("p_ページ_02.tif", "p_ページ_03.tif")
         Ui.Run(Sub()
                    Using dialogs As New Dialogs(), main As MainForm = Ui.Open()
                        main.PathText.Text = folder
                        main.TypesOption(1).Checked = True
                        main.NameText.Text = "p"
-                       main.ToText.Text = "2"
+                       main.FromText.Text = "2"
+                       main.ToText.Text = "3"
                        main.GoPDFCheck.CheckState = CheckState.Checked
                        main.PDFFileNameText.Text = "out"
                        main.PDFStdCombo.Text = "PDF/X-3:2002"
@@ -176,8 +177,8 @@ Public Class PlacementTests
     End Sub
 
     <Fact>
-    Public Sub MissingFilesEmptyPdfNameAndBadDpiStopTheRun()
-        Dim folder As String = Ui.NewFolder("m_ページ_01.tif", "m_ページ_03.tif")
+    Public Sub MissingOrUnplaceableFilesEmptyPdfNameAndBadDpiStopTheRun()
+        Dim folder As String = Ui.NewFolder("m_ページ_01.tif", "m_ページ_03.tif", "m_ページ_01.dat")
         Ui.Run(Sub()
                    Using dialogs As New Dialogs(), main As MainForm = Ui.Open()
                        main.PathText.Text = folder
@@ -210,7 +211,13 @@ Public Class PlacementTests
                        main.ColorDPIText.Text = "30"
                        main.StartButton.PerformClick()
                        Assert.Equal("カラー画像のdpi設定が不正です。", dialogs.Messages(3))
-                       Assert.Equal(4, dialogs.Messages.Count)
+
+                       ' InDesign fails to place a file of a format it does not read.
+                       main.KakuchoshiText.Text = "dat"
+                       main.ToText.Text = "1"
+                       main.StartButton.PerformClick()
+                       Assert.Equal("1ページ目(" & folder & "\m_ページ_01.dat)が貼り込めません。", dialogs.Messages(4))
+                       Assert.Equal(5, dialogs.Messages.Count)
                    End Using
                End Sub)
         Assert.Empty(Directory.GetFiles(folder, "*.pdf"))

@@ -15,10 +15,10 @@ Public Class Application
         End Get
     End Property
 
-    ''' <summary>The last document added; an error when none is open.</summary>
+    ''' <summary>The last document added; a COM error, as from InDesign, when none is open.</summary>
     Public ReadOnly Property ActiveDocument As Document
         Get
-            If openDocuments.List.Count = 0 Then Throw New InvalidOperationException("No document is open.")
+            If openDocuments.List.Count = 0 Then Throw New COMException("No document is open.", &H80004005)
             Return openDocuments.List(openDocuments.List.Count - 1)
         End Get
     End Property

@@ -3,8 +3,12 @@
 
 Public Class Document
     Public ReadOnly Property ViewPreferences As New ViewPreferences()
-    Public ReadOnly Property DocumentPreferences As New DocumentPreferences()
+    Public ReadOnly Property DocumentPreferences As DocumentPreferences
     Public ReadOnly Property Pages As New Pages()
+
+    Public Sub New()
+        DocumentPreferences = New DocumentPreferences(ViewPreferences)
+    End Sub
 
     ''' <summary>Writes the document and every export preference that was set to fileName as text.</summary>
     Public Sub Export(ByVal format As idExportFormat, ByVal fileName As String)
@@ -37,8 +41,14 @@ Public Class ViewPreferences
 End Class
 
 Public Class DocumentPreferences
+    Private ReadOnly view As ViewPreferences
+    ' The page size in millimetres.
     Private width As Double = 210
     Private height As Double = 297
+
+    Friend Sub New(ByVal view As ViewPreferences)
+        Me.view = view
+    End Sub
 
     Public Property DocumentBleedUniformSize As Boolean
     Public Property DocumentBleedTopOffset As Double
@@ -47,24 +57,52 @@ Public Class DocumentPreferences
     Public Property DocumentBleedOutsideOrRightOffset As Double
     Public Property FacingPages As Boolean
 
-    ''' <summary>Takes a number or text with a unit ("210mm") and reads back as the number.</summary>
+    ''' <summary>
+    ''' Takes a number in the document's units or text with a unit ("210mm"), and reads back as a
+    ''' number in the document's units.
+    ''' </summary>
     Public Property PageWidth As Object
         Get
-            Return width
+            Return width / Millimetres(view.HorizontalMeasurementUnits)
         End Get
         Set(ByVal value As Object)
-            width = Val(value)
+            width = ToMillimetres(value, view.HorizontalMeasurementUnits)
         End Set
     End Property
 
     Public Property PageHeight As Object
         Get
-            Return height
+            Return height / Millimetres(view.VerticalMeasurementUnits)
         End Get
         Set(ByVal value As Object)
-            height = Val(value)
+            height = ToMillimetres(value, view.VerticalMeasurementUnits)
         End Set
     End Property
+
+    ''' <summary>A number in units, or in the unit that follows it (mm, cm, in, pt, p or ha).</summary>
+    Private Shared Function ToMillimetres(ByVal value As Object, ByVal units As idMeasurementUnits) As Double
+        Dim text As String = CStr(value)
+        Select Case LCase(text.TrimStart("0123456789.+- ".ToCharArray()).Trim())
+            Case "mm" : units = idMeasurementUnits.idMillimeters
+            Case "cm" : units = idMeasurementUnits.idCentimeters
+            Case "in" : units = idMeasurementUnits.idInches
+            Case "pt" : units = idMeasurementUnits.idPoints
+            Case "p" : units = idMeasurementUnits.idPicas
+            Case "ha" : units = idMeasurementUnits.idHa
+        End Select
+        Return Val(text) * Millimetres(units)
+    End Function
+
+    Private Shared Function Millimetres(ByVal units As idMeasurementUnits) As Double
+        Select Case units
+            Case idMeasurementUnits.idPoints : Return 25.4 / 72
+            Case idMeasurementUnits.idPicas : Return 25.4 / 6
+            Case idMeasurementUnits.idInches : Return 25.4
+            Case idMeasurementUnits.idCentimeters : Return 10
+            Case idMeasurementUnits.idHa : Return 0.25
+            Case Else : Return 1
+        End Select
+    End Function
 End Class
 
 Public Class Pages
@@ -96,10 +134,14 @@ Public Class Page
 
     ''' <summary>
     ''' Puts the file in front on this page at placePoint {x, y}; a PDF takes the page number and
-    ''' crop of the application's PDFPlacePreferences. An error when the file does not exist.
+    ''' crop of the application's PDFPlacePreferences. A COM error, as from InDesign, when the file
+    ''' does not exist or is not of an image or PDF format that InDesign places.
     ''' </summary>
     Public Sub Place(ByVal fileName As String, ByVal placePoint As Object())
-        If Not File.Exists(fileName) Then Throw New FileNotFoundException("The file to place does not exist.", fileName)
+        Dim placeable() As String = {".pdf", ".ai", ".eps", ".psd", ".tif", ".tiff", ".jpg", ".jpeg", ".png", ".gif", ".bmp"}
+        If Not File.Exists(fileName) OrElse Not placeable.Contains(LCase(Path.GetExtension(fileName))) Then
+            Throw New COMException("The file can't be placed: " & fileName, &H80004005)
+        End If
         Dim item As New PageItem(PageItems, fileName, placePoint)
         If LCase(Path.GetExtension(fileName)) = ".pdf" Then
             item.PDFPage = Application.PlacePreferences.PageNumber & " (" & Application.PlacePreferences.PDFCrop.ToString() & ")"
