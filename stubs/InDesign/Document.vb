@@ -139,11 +139,12 @@ Public Class Page
     ''' </summary>
     Public Sub Place(ByVal fileName As String, ByVal placePoint As Object())
         Dim placeable() As String = {".pdf", ".ai", ".eps", ".psd", ".tif", ".tiff", ".jpg", ".jpeg", ".png", ".gif", ".bmp"}
-        If Not File.Exists(fileName) OrElse Not placeable.Contains(LCase(Path.GetExtension(fileName))) Then
+        Dim extension As String = LCase(Path.GetExtension(fileName))
+        If Not File.Exists(fileName) OrElse Not placeable.Contains(extension) Then
             Throw New COMException("The file can't be placed: " & fileName, &H80004005)
         End If
         Dim item As New PageItem(PageItems, fileName, placePoint)
-        If LCase(Path.GetExtension(fileName)) = ".pdf" Then
+        If extension = ".pdf" Then
             item.PDFPage = Application.PlacePreferences.PageNumber & " (" & Application.PlacePreferences.PDFCrop.ToString() & ")"
         End If
         PageItems.List.Insert(0, item)
