@@ -117,7 +117,7 @@ FormLoadJMP:
         ' Every path into the form load leaves TestMode False.
         TestMode = False
 
-        PathText.Text = GetSetting("autoindddeployment", "COMMON", "PathText", "c:\")
+        PathText.Text = GetSetting(AppName, "COMMON", "PathText", "c:\")
 
         If FileExist(CDir & "pathtext.txt") Then
             ' File number 1 is fixed, so no other file may be open under that number here. Each
@@ -129,18 +129,18 @@ FormLoadJMP:
             Loop
             FileClose(1)
         End If
-        NameText.Text = GetSetting("autoindddeployment", "COMMON", "NameText", "")
-        KugiriText.Text = GetSetting("autoindddeployment", "COMMON", "KugiriText", "_ページ_")
+        NameText.Text = GetSetting(AppName, "COMMON", "NameText", "")
+        KugiriText.Text = GetSetting(AppName, "COMMON", "KugiriText", "_ページ_")
 
-        KakuchoshiText.Text = GetSetting("autoindddeployment", "COMMON", "KakuchoshiText", ".tif")
-        XText.Text = GetSetting("autoindddeployment", "COMMON", "XText", "0")
-        YText.Text = GetSetting("autoindddeployment", "COMMON", "YText", "0")
-        X1Text.Text = GetSetting("autoindddeployment", "COMMON", "X1Text", "0")
-        Y1Text.Text = GetSetting("autoindddeployment", "COMMON", "Y1Text", "0")
+        KakuchoshiText.Text = GetSetting(AppName, "COMMON", "KakuchoshiText", ".tif")
+        XText.Text = GetSetting(AppName, "COMMON", "XText", "0")
+        YText.Text = GetSetting(AppName, "COMMON", "YText", "0")
+        X1Text.Text = GetSetting(AppName, "COMMON", "X1Text", "0")
+        Y1Text.Text = GetSetting(AppName, "COMMON", "Y1Text", "0")
         KetaCombo.Items.Clear()
         ' Text is set before the list is filled, so a saved value is kept even when it is not
         ' among the items.
-        KetaCombo.Text = GetSetting("autoindddeployment", "COMMON", "KetaCombo", "2")
+        KetaCombo.Text = GetSetting(AppName, "COMMON", "KetaCombo", "2")
         KetaCombo.Items.Add(("1"))
         KetaCombo.Items.Add(("2"))
         KetaCombo.Items.Add(("3"))
@@ -148,12 +148,12 @@ FormLoadJMP:
         KetaCombo.Items.Add(("5"))
         ' CShort throws if the stored value is not numeric; 0, 1 and 2 map to unchecked, checked
         ' and indeterminate.
-        IgnoreNoPageCheck.CheckState = CShort(GetSetting("autoindddeployment", "COMMON", "IgnoreNoPageCheck", CStr(0)))
+        IgnoreNoPageCheck.CheckState = CShort(GetSetting(AppName, "COMMON", "IgnoreNoPageCheck", "0"))
 
         DaishiCombo.Items.Clear()
-        FromText.Text = GetSetting("autoindddeployment", "COMMON", "FromText", "1")
-        ToText.Text = GetSetting("autoindddeployment", "COMMON", "ToText", "100")
-        DaishiCombo.Text = GetSetting("autoindddeployment", "COMMON", "DaishiCombo", "A4縦")
+        FromText.Text = GetSetting(AppName, "COMMON", "FromText", "1")
+        ToText.Text = GetSetting(AppName, "COMMON", "ToText", "100")
+        DaishiCombo.Text = GetSetting(AppName, "COMMON", "DaishiCombo", "A4縦")
         DaishiCombo.Items.Add(("A2縦"))
         DaishiCombo.Items.Add(("A2横"))
         DaishiCombo.Items.Add(("A3縦"))
@@ -176,30 +176,30 @@ FormLoadJMP:
         DaishiCombo.Items.Add(("B6横"))
         DaishiCombo.Items.Add(("カスタム"))
         PDFCropCombo.Items.Clear()
-        PDFCropCombo.Text = GetSetting("autoindddeployment", "COMMON", "PDFCropCombo", "メディア")
+        PDFCropCombo.Text = GetSetting(AppName, "COMMON", "PDFCropCombo", "メディア")
         PDFCropCombo.Items.Add(("アート"))
         PDFCropCombo.Items.Add(("トリミング"))
         PDFCropCombo.Items.Add(("メディア"))
         UnitCombo.Items.Clear()
-        UnitCombo.Text = GetSetting("autoindddeployment", "COMMON", "UnitCombo", "mm")
+        UnitCombo.Text = GetSetting(AppName, "COMMON", "UnitCombo", "mm")
         UnitCombo.Items.Add(("cm"))
         UnitCombo.Items.Add(("mm"))
         UnitCombo.Items.Add(("inch"))
         UnitCombo.Items.Add(("pica"))
         UnitCombo.Items.Add(("point"))
         UnitCombo.Items.Add(("歯"))
-        WidthText.Text = GetSetting("autoindddeployment", "COMMON", "WidthText", "210")
-        HeightText.Text = GetSetting("autoindddeployment", "COMMON", "HeightText", "297")
-        MihirakiCheck.CheckState = CShort(GetSetting("autoindddeployment", "COMMON", "MihirakiCheck", CStr(0)))
-        BleedText.Text = GetSetting("autoindddeployment", "COMMON", "BleedText", "3")
-        TLText.Text = GetSetting("autoindddeployment", "COMMON", "TLText", "0")
-        TRText.Text = GetSetting("autoindddeployment", "COMMON", "TRText", "0")
-        TUText.Text = GetSetting("autoindddeployment", "COMMON", "TUText", "0")
-        TDText.Text = GetSetting("autoindddeployment", "COMMON", "TDText", "0")
-        TrimCheck.CheckState = CShort(GetSetting("autoindddeployment", "COMMON", "TrimCheck", CStr(0)))
+        WidthText.Text = GetSetting(AppName, "COMMON", "WidthText", "210")
+        HeightText.Text = GetSetting(AppName, "COMMON", "HeightText", "297")
+        MihirakiCheck.CheckState = CShort(GetSetting(AppName, "COMMON", "MihirakiCheck", "0"))
+        BleedText.Text = GetSetting(AppName, "COMMON", "BleedText", "3")
+        TLText.Text = GetSetting(AppName, "COMMON", "TLText", "0")
+        TRText.Text = GetSetting(AppName, "COMMON", "TRText", "0")
+        TUText.Text = GetSetting(AppName, "COMMON", "TUText", "0")
+        TDText.Text = GetSetting(AppName, "COMMON", "TDText", "0")
+        TrimCheck.CheckState = CShort(GetSetting(AppName, "COMMON", "TrimCheck", "0"))
 
         ' Any nonzero stored value selects the second naming option.
-        If CDbl(GetSetting("autoindddeployment", "COMMON", "NameOption", CStr(0))) = 0 Then
+        If CDbl(GetSetting(AppName, "COMMON", "NameOption", "0")) = 0 Then
             NameOption(1).Checked = False
             NameOption(0).Checked = True
         Else
@@ -210,16 +210,16 @@ FormLoadJMP:
         ' Called after TrimCheck is restored so the trim fields' enabled state matches it.
         Call CheckTrimCheck()
 
-        RotText1.Text = GetSetting("autoindddeployment", "COMMON", "RotText1", "0")
-        RotText2.Text = GetSetting("autoindddeployment", "COMMON", "RotText2", "0")
+        RotText1.Text = GetSetting(AppName, "COMMON", "RotText1", "0")
+        RotText2.Text = GetSetting(AppName, "COMMON", "RotText2", "0")
 
-        DupX.Text = GetSetting("autoindddeployment", "COMMON", "DupX", "0.025")
-        DupY.Text = GetSetting("autoindddeployment", "COMMON", "DupY", "0.025")
-        DupCheck.CheckState = CShort(GetSetting("autoindddeployment", "COMMON", "DupCheck", CStr(0)))
+        DupX.Text = GetSetting(AppName, "COMMON", "DupX", "0.025")
+        DupY.Text = GetSetting(AppName, "COMMON", "DupY", "0.025")
+        DupCheck.CheckState = CShort(GetSetting(AppName, "COMMON", "DupCheck", "0"))
         Call CheckDupCheck()
 
         ' TypesOption defaults to the first option, DaishiOption to the second.
-        i = CInt(GetSetting("autoindddeployment", "COMMON", "TypesOption", CStr(0)))
+        i = CInt(GetSetting(AppName, "COMMON", "TypesOption", "0"))
         If i = 0 Then
             TypesOption(0).Checked = True
         Else
@@ -227,102 +227,102 @@ FormLoadJMP:
 
         End If
 
-        i = CInt(GetSetting("autoindddeployment", "COMMON", "DaishiOption", CStr(1)))
+        i = CInt(GetSetting(AppName, "COMMON", "DaishiOption", "1"))
         If i = 0 Then
             DaishiOption(0).Checked = True
         Else
             DaishiOption(1).Checked = True
         End If
 
-        PDFFileNameText.Text = GetSetting("autoindddeployment", "COMMON", "PDFFileNameText", "")
-        GoPDFCheck.CheckState = CShort(GetSetting("autoindddeployment", "COMMON", "GoPDFCheck", CStr(0)))
+        PDFFileNameText.Text = GetSetting(AppName, "COMMON", "PDFFileNameText", "")
+        GoPDFCheck.CheckState = CShort(GetSetting(AppName, "COMMON", "GoPDFCheck", "0"))
         Call CheckPDFCheck()
 
         PDFStdCombo.Items.Clear()
-        PDFStdCombo.Text = GetSetting("autoindddeployment", "COMMON", "PDFStdCombo", "PDF/X-1a:2001")
+        PDFStdCombo.Text = GetSetting(AppName, "COMMON", "PDFStdCombo", "PDF/X-1a:2001")
         PDFStdCombo.Items.Add(("なし"))
         PDFStdCombo.Items.Add(("PDF/X-1a:2001"))
         PDFStdCombo.Items.Add(("PDF/X-1a:2003"))
         PDFStdCombo.Items.Add(("PDF/X-3:2002"))
         PDFStdCombo.Items.Add(("PDF/X-3:2003"))
         PDFGokanCombo.Items.Clear()
-        PDFGokanCombo.Text = GetSetting("autoindddeployment", "COMMON", "PDFGokanCombo", "Acrobat4(PDF1.3)")
+        PDFGokanCombo.Text = GetSetting(AppName, "COMMON", "PDFGokanCombo", "Acrobat4(PDF1.3)")
         PDFGokanCombo.Items.Add(("Acrobat4(PDF1.3)"))
         PDFGokanCombo.Items.Add(("Acrobat5(PDF1.4)"))
         PDFGokanCombo.Items.Add(("Acrobat6(PDF1.5)"))
         PDFGokanCombo.Items.Add(("Acrobat7(PDF1.6)"))
         ColorSamplingCombo.Items.Clear()
-        ColorSamplingCombo.Text = GetSetting("autoindddeployment", "COMMON", "ColorSamplingCombo", "バイキュービックダウンサンプリング")
+        ColorSamplingCombo.Text = GetSetting(AppName, "COMMON", "ColorSamplingCombo", "バイキュービックダウンサンプリング")
         ColorSamplingCombo.Items.Add(("ダウンサンプリングなし"))
         ColorSamplingCombo.Items.Add(("標準ダウンサンプリング"))
         ColorSamplingCombo.Items.Add(("サブバイキュービックダウンサンプリング"))
         ColorSamplingCombo.Items.Add(("バイキュービックダウンサンプリング"))
         ColorGashitsuCombo.Items.Clear()
-        ColorGashitsuCombo.Text = GetSetting("autoindddeployment", "COMMON", "ColorGashitsuCombo", "最低")
+        ColorGashitsuCombo.Text = GetSetting(AppName, "COMMON", "ColorGashitsuCombo", "最低")
         ColorGashitsuCombo.Items.Add(("最低"))
         ColorGashitsuCombo.Items.Add(("低解像度"))
         ColorGashitsuCombo.Items.Add(("標準"))
         ColorGashitsuCombo.Items.Add(("高解像度"))
         ColorGashitsuCombo.Items.Add(("最高"))
         ColorCompressCombo.Items.Clear()
-        ColorCompressCombo.Text = GetSetting("autoindddeployment", "COMMON", "ColorCompressCombo", "自動")
+        ColorCompressCombo.Text = GetSetting(AppName, "COMMON", "ColorCompressCombo", "自動")
         ColorCompressCombo.Items.Add(("なし"))
         ColorCompressCombo.Items.Add(("自動"))
         ColorCompressCombo.Items.Add(("JPEG"))
         ColorCompressCombo.Items.Add(("ZIP"))
-        ColorDPIText.Text = GetSetting("autoindddeployment", "COMMON", "ColorDPIText", "300")
+        ColorDPIText.Text = GetSetting(AppName, "COMMON", "ColorDPIText", "300")
         GraySamplingCombo.Items.Clear()
-        GraySamplingCombo.Text = GetSetting("autoindddeployment", "COMMON", "GraySamplingCombo", "バイキュービックダウンサンプリング")
+        GraySamplingCombo.Text = GetSetting(AppName, "COMMON", "GraySamplingCombo", "バイキュービックダウンサンプリング")
         GraySamplingCombo.Items.Add(("ダウンサンプリングなし"))
         GraySamplingCombo.Items.Add(("標準ダウンサンプリング"))
         GraySamplingCombo.Items.Add(("サブバイキュービックダウンサンプリング"))
         GraySamplingCombo.Items.Add(("バイキュービックダウンサンプリング"))
         GrayGashitsuCombo.Items.Clear()
-        GrayGashitsuCombo.Text = GetSetting("autoindddeployment", "COMMON", "GrayGashitsuCombo", "最低")
+        GrayGashitsuCombo.Text = GetSetting(AppName, "COMMON", "GrayGashitsuCombo", "最低")
         GrayGashitsuCombo.Items.Add(("最低"))
         GrayGashitsuCombo.Items.Add(("低解像度"))
         GrayGashitsuCombo.Items.Add(("標準"))
         GrayGashitsuCombo.Items.Add(("高解像度"))
         GrayGashitsuCombo.Items.Add(("最高"))
         GrayCompressCombo.Items.Clear()
-        GrayCompressCombo.Text = GetSetting("autoindddeployment", "COMMON", "GrayCompressCombo", "自動")
+        GrayCompressCombo.Text = GetSetting(AppName, "COMMON", "GrayCompressCombo", "自動")
         GrayCompressCombo.Items.Add(("なし"))
         GrayCompressCombo.Items.Add(("自動"))
         GrayCompressCombo.Items.Add(("JPEG"))
         GrayCompressCombo.Items.Add(("ZIP"))
-        GrayDPIText.Text = GetSetting("autoindddeployment", "COMMON", "GrayDPIText", "600")
+        GrayDPIText.Text = GetSetting(AppName, "COMMON", "GrayDPIText", "600")
         MonoSamplingCombo.Items.Clear()
-        MonoSamplingCombo.Text = GetSetting("autoindddeployment", "COMMON", "MonoSamplingCombo", "バイキュービックダウンサンプリング")
+        MonoSamplingCombo.Text = GetSetting(AppName, "COMMON", "MonoSamplingCombo", "バイキュービックダウンサンプリング")
         MonoSamplingCombo.Items.Add(("ダウンサンプリングなし"))
         MonoSamplingCombo.Items.Add(("標準ダウンサンプリング"))
         MonoSamplingCombo.Items.Add(("サブバイキュービックダウンサンプリング"))
         MonoSamplingCombo.Items.Add(("バイキュービックダウンサンプリング"))
         MonoCompressCombo.Items.Clear()
-        MonoCompressCombo.Text = GetSetting("autoindddeployment", "COMMON", "MonoCompressCombo", "なし")
+        MonoCompressCombo.Text = GetSetting(AppName, "COMMON", "MonoCompressCombo", "なし")
         MonoCompressCombo.Items.Add(("なし"))
         MonoCompressCombo.Items.Add(("CCITT GROUP3"))
         MonoCompressCombo.Items.Add(("CCITT GROUP4"))
         MonoCompressCombo.Items.Add(("ZIP"))
         MonoCompressCombo.Items.Add(("RLE"))
-        MonoDPIText.Text = GetSetting("autoindddeployment", "COMMON", "MonoDPIText", "1200")
+        MonoDPIText.Text = GetSetting(AppName, "COMMON", "MonoDPIText", "1200")
 
-        TextLineArtCheck.CheckState = CShort(GetSetting("autoindddeployment", "COMMON", "TextLineArtCheck", CStr(1)))
-        CropCheck.CheckState = CShort(GetSetting("autoindddeployment", "COMMON", "CropCheck", CStr(1)))
-        ThumbnailCheck.CheckState = CShort(GetSetting("autoindddeployment", "COMMON", "ThumbnailCheck", CStr(0)))
-        PageInformationCheck.CheckState = CShort(GetSetting("autoindddeployment", "COMMON", "PageInformationCheck", CStr(0)))
+        TextLineArtCheck.CheckState = CShort(GetSetting(AppName, "COMMON", "TextLineArtCheck", "1"))
+        CropCheck.CheckState = CShort(GetSetting(AppName, "COMMON", "CropCheck", "1"))
+        ThumbnailCheck.CheckState = CShort(GetSetting(AppName, "COMMON", "ThumbnailCheck", "0"))
+        PageInformationCheck.CheckState = CShort(GetSetting(AppName, "COMMON", "PageInformationCheck", "0"))
 
-        UseTomboCheck.CheckState = CShort(GetSetting("autoindddeployment", "COMMON", "UseTomboCheck", CStr(0)))
-        TomboCheck1.CheckState = CShort(GetSetting("autoindddeployment", "COMMON", "TomboCheck1", CStr(0)))
-        TomboCheck2.CheckState = CShort(GetSetting("autoindddeployment", "COMMON", "TomboCheck2", CStr(0)))
-        TomboCheck3.CheckState = CShort(GetSetting("autoindddeployment", "COMMON", "TomboCheck3", CStr(0)))
+        UseTomboCheck.CheckState = CShort(GetSetting(AppName, "COMMON", "UseTomboCheck", "0"))
+        TomboCheck1.CheckState = CShort(GetSetting(AppName, "COMMON", "TomboCheck1", "0"))
+        TomboCheck2.CheckState = CShort(GetSetting(AppName, "COMMON", "TomboCheck2", "0"))
+        TomboCheck3.CheckState = CShort(GetSetting(AppName, "COMMON", "TomboCheck3", "0"))
 
         TomboCombo1.Items.Clear()
-        TomboCombo1.Text = GetSetting("autoindddeployment", "COMMON", "TomboCombo1", "丸付きセンター")
+        TomboCombo1.Text = GetSetting(AppName, "COMMON", "TomboCombo1", "丸付きセンター")
         TomboCombo1.Items.Add(("西洋トンボ"))
         TomboCombo1.Items.Add(("丸付きセンター"))
         TomboCombo1.Items.Add(("丸なしセンター"))
         TomboCombo2.Items.Clear()
-        TomboCombo2.Text = GetSetting("autoindddeployment", "COMMON", "TomboCombo2", "0.10mm")
+        TomboCombo2.Text = GetSetting(AppName, "COMMON", "TomboCombo2", "0.10mm")
         TomboCombo2.Items.Add(("0.125pt"))
         TomboCombo2.Items.Add(("0.25pt"))
         TomboCombo2.Items.Add(("0.50pt"))
@@ -342,9 +342,9 @@ FormLoadJMP:
 
         ' The default centres the form on the primary screen, so Width and Height must already be
         ' final here.
-        Left = CSng(GetSetting("autoindddeployment", "COMMON", "MeLeft", CStr((System.Windows.Forms.Screen.PrimaryScreen.Bounds.Width - Width) / 2)))
-        Top = CSng(GetSetting("autoindddeployment", "COMMON", "MeTop", CStr((System.Windows.Forms.Screen.PrimaryScreen.Bounds.Height - Height) / 2)))
-        VerLabel.Text = "V1.67"
+        Left = CSng(GetSetting(AppName, "COMMON", "MeLeft", CStr((System.Windows.Forms.Screen.PrimaryScreen.Bounds.Width - Width) / 2)))
+        Top = CSng(GetSetting(AppName, "COMMON", "MeTop", CStr((System.Windows.Forms.Screen.PrimaryScreen.Bounds.Height - Height) / 2)))
+        VerLabel.Text = "V" & Ver
 
     End Sub
 

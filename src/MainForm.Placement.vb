@@ -201,7 +201,7 @@ Partial Friend Class MainForm
     	nStep = 1
         If FromPage > ToPage Then
             QQ = MsgBox("逆順に配置しますか？", MsgBoxStyle.YesNo + MsgBoxStyle.Question, "逆順配置")
-            If QQ = CInt(MsgBoxResult.Yes) Then
+            If QQ = MsgBoxResult.Yes Then
                 RevHaichi = True
                 nStep = -1
             End If

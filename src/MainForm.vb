@@ -186,12 +186,12 @@ Partial Friend Class MainForm
     End Sub
 
     ''' <summary>
-    ''' CheckState 1 is Checked. Unchecked (0) and Indeterminate (2) both disable the offsets. Kept
+    ''' Only Checked enables the offsets. Unchecked and Indeterminate both disable them. Kept
     ''' apart from the handler so the rule can be applied without a state change.
     ''' </summary>
     Sub CheckDupCheck()
 
-        If DupCheck.CheckState = 1 Then
+        If DupCheck.CheckState = CheckState.Checked Then
             DupX.Enabled = True
             DupY.Enabled = True
         Else
@@ -250,95 +250,95 @@ Partial Friend Class MainForm
 
         '前回起動時の状態を記録しておく
 
-        SaveSetting("autoindddeployment", "COMMON", "PathText", PathText.Text)
+        SaveSetting(AppName, "COMMON", "PathText", PathText.Text)
         ' SaveSetting stores each value under the current user's VB and VBA Program Settings
         ' registry key, application autoindddeployment, section COMMON. Key names match the
         ' control names, so renaming a key loses the saved value.
-        SaveSetting("autoindddeployment", "COMMON", "NameText", NameText.Text)
-        SaveSetting("autoindddeployment", "COMMON", "KugiriText", KugiriText.Text)
-        SaveSetting("autoindddeployment", "COMMON", "KakuchoshiText", KakuchoshiText.Text)
+        SaveSetting(AppName, "COMMON", "NameText", NameText.Text)
+        SaveSetting(AppName, "COMMON", "KugiriText", KugiriText.Text)
+        SaveSetting(AppName, "COMMON", "KakuchoshiText", KakuchoshiText.Text)
         ' Check boxes are saved as their CheckState number: 0 unchecked, 1 checked, 2
         ' indeterminate.
-        SaveSetting("autoindddeployment", "COMMON", "IgnoreNoPageCheck", IgnoreNoPageCheck.CheckState)
-        SaveSetting("autoindddeployment", "COMMON", "XText", XText.Text)
-        SaveSetting("autoindddeployment", "COMMON", "YText", YText.Text)
-        SaveSetting("autoindddeployment", "COMMON", "X1Text", X1Text.Text)
-        SaveSetting("autoindddeployment", "COMMON", "Y1Text", Y1Text.Text)
-        SaveSetting("autoindddeployment", "COMMON", "KetaCombo", KetaCombo.Text)
-        SaveSetting("autoindddeployment", "COMMON", "FromText", FromText.Text)
-        SaveSetting("autoindddeployment", "COMMON", "ToText", ToText.Text)
-        SaveSetting("autoindddeployment", "COMMON", "DaishiCombo", DaishiCombo.Text)
-        SaveSetting("autoindddeployment", "COMMON", "WidthText", WidthText.Text)
-        SaveSetting("autoindddeployment", "COMMON", "HeightText", HeightText.Text)
-        SaveSetting("autoindddeployment", "COMMON", "MihirakiCheck", MihirakiCheck.CheckState)
-        SaveSetting("autoindddeployment", "COMMON", "BleedText", BleedText.Text)
-        SaveSetting("autoindddeployment", "COMMON", "TLText", TLText.Text)
-        SaveSetting("autoindddeployment", "COMMON", "TRText", TRText.Text)
-        SaveSetting("autoindddeployment", "COMMON", "TUText", TUText.Text)
-        SaveSetting("autoindddeployment", "COMMON", "TDText", TDText.Text)
-        SaveSetting("autoindddeployment", "COMMON", "TrimCheck", TrimCheck.CheckState)
-        SaveSetting("autoindddeployment", "COMMON", "DupX", DupX.Text)
-        SaveSetting("autoindddeployment", "COMMON", "DupY", DupY.Text)
-        SaveSetting("autoindddeployment", "COMMON", "DupCheck", DupCheck.CheckState)
-        SaveSetting("autoindddeployment", "COMMON", "RotText1", RotText1.Text)
-        SaveSetting("autoindddeployment", "COMMON", "RotText2", RotText2.Text)
-        SaveSetting("autoindddeployment", "COMMON", "UnitCombo", UnitCombo.Text)
-        SaveSetting("autoindddeployment", "COMMON", "PDFCropCombo", PDFCropCombo.Text)
+        SaveSetting(AppName, "COMMON", "IgnoreNoPageCheck", IgnoreNoPageCheck.CheckState)
+        SaveSetting(AppName, "COMMON", "XText", XText.Text)
+        SaveSetting(AppName, "COMMON", "YText", YText.Text)
+        SaveSetting(AppName, "COMMON", "X1Text", X1Text.Text)
+        SaveSetting(AppName, "COMMON", "Y1Text", Y1Text.Text)
+        SaveSetting(AppName, "COMMON", "KetaCombo", KetaCombo.Text)
+        SaveSetting(AppName, "COMMON", "FromText", FromText.Text)
+        SaveSetting(AppName, "COMMON", "ToText", ToText.Text)
+        SaveSetting(AppName, "COMMON", "DaishiCombo", DaishiCombo.Text)
+        SaveSetting(AppName, "COMMON", "WidthText", WidthText.Text)
+        SaveSetting(AppName, "COMMON", "HeightText", HeightText.Text)
+        SaveSetting(AppName, "COMMON", "MihirakiCheck", MihirakiCheck.CheckState)
+        SaveSetting(AppName, "COMMON", "BleedText", BleedText.Text)
+        SaveSetting(AppName, "COMMON", "TLText", TLText.Text)
+        SaveSetting(AppName, "COMMON", "TRText", TRText.Text)
+        SaveSetting(AppName, "COMMON", "TUText", TUText.Text)
+        SaveSetting(AppName, "COMMON", "TDText", TDText.Text)
+        SaveSetting(AppName, "COMMON", "TrimCheck", TrimCheck.CheckState)
+        SaveSetting(AppName, "COMMON", "DupX", DupX.Text)
+        SaveSetting(AppName, "COMMON", "DupY", DupY.Text)
+        SaveSetting(AppName, "COMMON", "DupCheck", DupCheck.CheckState)
+        SaveSetting(AppName, "COMMON", "RotText1", RotText1.Text)
+        SaveSetting(AppName, "COMMON", "RotText2", RotText2.Text)
+        SaveSetting(AppName, "COMMON", "UnitCombo", UnitCombo.Text)
+        SaveSetting(AppName, "COMMON", "PDFCropCombo", PDFCropCombo.Text)
 
 
         ' Only two states are kept: "0" when the first button is checked and "1" for anything
         ' else.
         If TypesOption(0).Checked = True Then
-            SaveSetting("autoindddeployment", "COMMON", "TypesOption", "0")
+            SaveSetting(AppName, "COMMON", "TypesOption", "0")
         Else
-            SaveSetting("autoindddeployment", "COMMON", "TypesOption", "1")
+            SaveSetting(AppName, "COMMON", "TypesOption", "1")
         End If
 
         If DaishiOption(0).Checked = True Then
-            SaveSetting("autoindddeployment", "COMMON", "DaishiOption", "0")
+            SaveSetting(AppName, "COMMON", "DaishiOption", "0")
         Else
-            SaveSetting("autoindddeployment", "COMMON", "DaishiOption", "1")
+            SaveSetting(AppName, "COMMON", "DaishiOption", "1")
         End If
 
-        SaveSetting("autoindddeployment", "COMMON", "GoPDFCheck", GoPDFCheck.CheckState)
-        SaveSetting("autoindddeployment", "COMMON", "PDFFileNameText", PDFFileNameText.Text)
-        SaveSetting("autoindddeployment", "COMMON", "PDFStdCombo", PDFStdCombo.Text)
-        SaveSetting("autoindddeployment", "COMMON", "PDFGokanCombo", PDFGokanCombo.Text)
-        SaveSetting("autoindddeployment", "COMMON", "ColorSamplingCombo", ColorSamplingCombo.Text)
-        SaveSetting("autoindddeployment", "COMMON", "ColorGashitsuCombo", ColorGashitsuCombo.Text)
-        SaveSetting("autoindddeployment", "COMMON", "ColorCompressCombo", ColorCompressCombo.Text)
-        SaveSetting("autoindddeployment", "COMMON", "ColorDPIText", ColorDPIText.Text)
-        SaveSetting("autoindddeployment", "COMMON", "GraySamplingCombo", GraySamplingCombo.Text)
-        SaveSetting("autoindddeployment", "COMMON", "GrayGashitsuCombo", GrayGashitsuCombo.Text)
-        SaveSetting("autoindddeployment", "COMMON", "GrayCompressCombo", GrayCompressCombo.Text)
-        SaveSetting("autoindddeployment", "COMMON", "GrayDPIText", GrayDPIText.Text)
-        SaveSetting("autoindddeployment", "COMMON", "MonoSamplingCombo", MonoSamplingCombo.Text)
-        SaveSetting("autoindddeployment", "COMMON", "MonoCompressCombo", MonoCompressCombo.Text)
-        SaveSetting("autoindddeployment", "COMMON", "MonoDPIText", MonoDPIText.Text)
-        SaveSetting("autoindddeployment", "COMMON", "TextLineArtCheck", TextLineArtCheck.CheckState)
-        SaveSetting("autoindddeployment", "COMMON", "ThumbnailCheck", ThumbnailCheck.CheckState)
-        SaveSetting("autoindddeployment", "COMMON", "CropCheck", CropCheck.CheckState)
-        SaveSetting("autoindddeployment", "COMMON", "PageInformationCheck", PageInformationCheck.CheckState)
+        SaveSetting(AppName, "COMMON", "GoPDFCheck", GoPDFCheck.CheckState)
+        SaveSetting(AppName, "COMMON", "PDFFileNameText", PDFFileNameText.Text)
+        SaveSetting(AppName, "COMMON", "PDFStdCombo", PDFStdCombo.Text)
+        SaveSetting(AppName, "COMMON", "PDFGokanCombo", PDFGokanCombo.Text)
+        SaveSetting(AppName, "COMMON", "ColorSamplingCombo", ColorSamplingCombo.Text)
+        SaveSetting(AppName, "COMMON", "ColorGashitsuCombo", ColorGashitsuCombo.Text)
+        SaveSetting(AppName, "COMMON", "ColorCompressCombo", ColorCompressCombo.Text)
+        SaveSetting(AppName, "COMMON", "ColorDPIText", ColorDPIText.Text)
+        SaveSetting(AppName, "COMMON", "GraySamplingCombo", GraySamplingCombo.Text)
+        SaveSetting(AppName, "COMMON", "GrayGashitsuCombo", GrayGashitsuCombo.Text)
+        SaveSetting(AppName, "COMMON", "GrayCompressCombo", GrayCompressCombo.Text)
+        SaveSetting(AppName, "COMMON", "GrayDPIText", GrayDPIText.Text)
+        SaveSetting(AppName, "COMMON", "MonoSamplingCombo", MonoSamplingCombo.Text)
+        SaveSetting(AppName, "COMMON", "MonoCompressCombo", MonoCompressCombo.Text)
+        SaveSetting(AppName, "COMMON", "MonoDPIText", MonoDPIText.Text)
+        SaveSetting(AppName, "COMMON", "TextLineArtCheck", TextLineArtCheck.CheckState)
+        SaveSetting(AppName, "COMMON", "ThumbnailCheck", ThumbnailCheck.CheckState)
+        SaveSetting(AppName, "COMMON", "CropCheck", CropCheck.CheckState)
+        SaveSetting(AppName, "COMMON", "PageInformationCheck", PageInformationCheck.CheckState)
 
-        SaveSetting("autoindddeployment", "COMMON", "TomboCheck1", TomboCheck1.CheckState)
-        SaveSetting("autoindddeployment", "COMMON", "TomboCheck2", TomboCheck2.CheckState)
-        SaveSetting("autoindddeployment", "COMMON", "TomboCheck3", TomboCheck3.CheckState)
-        SaveSetting("autoindddeployment", "COMMON", "TomboCombo1", TomboCombo1.Text)
-        SaveSetting("autoindddeployment", "COMMON", "TomboCombo2", TomboCombo2.Text)
+        SaveSetting(AppName, "COMMON", "TomboCheck1", TomboCheck1.CheckState)
+        SaveSetting(AppName, "COMMON", "TomboCheck2", TomboCheck2.CheckState)
+        SaveSetting(AppName, "COMMON", "TomboCheck3", TomboCheck3.CheckState)
+        SaveSetting(AppName, "COMMON", "TomboCombo1", TomboCombo1.Text)
+        SaveSetting(AppName, "COMMON", "TomboCombo2", TomboCombo2.Text)
 
-        SaveSetting("autoindddeployment", "COMMON", "UseTomboCheck", UseTomboCheck.CheckState)
+        SaveSetting(AppName, "COMMON", "UseTomboCheck", UseTomboCheck.CheckState)
 
         If NameOption(0).Checked = True Then
-            SaveSetting("autoindddeployment", "COMMON", "NameOption", "0")
+            SaveSetting(AppName, "COMMON", "NameOption", "0")
         Else
-            SaveSetting("autoindddeployment", "COMMON", "NameOption", "1")
+            SaveSetting(AppName, "COMMON", "NameOption", "1")
         End If
 
         ' 1 is FormWindowState.Minimized. A minimized window reports off-screen coordinates, so
         ' the position is not written then and the last saved one stays.
         If Me.WindowState <> 1 Then
-            SaveSetting("autoindddeployment", "COMMON", "MeLeft", Me.Left)
-            SaveSetting("autoindddeployment", "COMMON", "MeTop", Me.Top)
+            SaveSetting(AppName, "COMMON", "MeLeft", Me.Left)
+            SaveSetting(AppName, "COMMON", "MeTop", Me.Top)
         End If
 
         ' CDir is joined to the file name directly, so it must already end with a path separator.
@@ -398,11 +398,11 @@ Partial Friend Class MainForm
     End Sub
 
     ''' <summary>
-    ''' Only CheckState 0 disables the PDF options. Checked and indeterminate both enable them.
+    ''' Only Unchecked disables the PDF options. Checked and indeterminate both enable them.
     ''' </summary>
     Sub CheckPDFCheck()
         'PDFする際のエッセンスのチェックボックス
-        If GoPDFCheck.CheckState = 0 Then
+        If GoPDFCheck.CheckState = CheckState.Unchecked Then
             PDFStdCombo.Enabled = False
             PDFGokanCombo.Enabled = False
             ColorSamplingCombo.Enabled = False
