@@ -19,14 +19,9 @@ Partial Friend Class MainForm
 		UnitCombo.SelectionLength = Len(UnitCombo.Text)
 	End Sub
 	Private Sub UnitCombo_KeyDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles UnitCombo.KeyDown
-		Dim KeyCode As Short = eventArgs.KeyCode
-		Dim Shift As Short = eventArgs.KeyData \ &H10000
-		KeyCode = 0
 		eventArgs.Handled = True
 	End Sub
 	Private Sub UnitCombo_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles UnitCombo.KeyPress
-		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
-		KeyAscii = 0
 		eventArgs.Handled = True
 	End Sub
 	

@@ -4,7 +4,7 @@ Partial Friend Class MainForm
     Inherits System.Windows.Forms.Form
 
     Public Sub ShowBar(ByRef lev As Double, ByRef p As Integer)
-        Dim i As Object
+        Dim i As Integer
         Dim s As String
         Dim htmp As Integer
 
@@ -353,7 +353,7 @@ FormLoadJMP:
     ''' searching the folder.
     ''' </summary>
     Public Function GetFileName(ByRef pg As Integer) As String
-        Dim i As Object
+        Dim i As Integer
         Dim Ket As Integer
 
         Dim A1 As String
@@ -442,32 +442,13 @@ Loop1EX:
         TLText.SelectionLength = Len(TLText.Text)
     End Sub
 
-    Private Sub TomboCombo1_KeyDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles TomboCombo1.KeyDown
-        Dim KeyCode As Short = eventArgs.KeyCode
-        Dim Shift As Short = eventArgs.KeyData \ &H10000
-
-        KeyCode = 0
-    End Sub
-
     ''' <summary>
     ''' Every typed character becomes Chr(0) and is marked handled, so the value can only be chosen
     ''' from the list.
     ''' </summary>
     Private Sub TomboCombo1_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles TomboCombo1.KeyPress
-        Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
-
-        KeyAscii = 0
-        eventArgs.KeyChar = Chr(KeyAscii)
-        If KeyAscii = 0 Then
-            eventArgs.Handled = True
-        End If
-    End Sub
-
-    Private Sub TomboCombo2_KeyDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles TomboCombo2.KeyDown
-        Dim KeyCode As Short = eventArgs.KeyCode
-        Dim Shift As Short = eventArgs.KeyData \ &H10000
-
-        KeyCode = 0
+        eventArgs.KeyChar = Chr(0)
+        eventArgs.Handled = True
     End Sub
 
     ''' <summary>
@@ -475,13 +456,8 @@ Loop1EX:
     ''' from the list.
     ''' </summary>
     Private Sub TomboCombo2_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles TomboCombo2.KeyPress
-        Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
-
-        KeyAscii = 0
-        eventArgs.KeyChar = Chr(KeyAscii)
-        If KeyAscii = 0 Then
-            eventArgs.Handled = True
-        End If
+        eventArgs.KeyChar = Chr(0)
+        eventArgs.Handled = True
     End Sub
 
     Private Sub ToText_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles ToText.TextChanged

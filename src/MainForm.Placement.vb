@@ -18,14 +18,12 @@ Partial Friend Class MainForm
 		Dim Fname As String
 		Dim nRev As Double
 		Dim nStep As Double
-        Dim sExt As String
 		Dim ToukaWidth, ToukaHeight, ToukaBleed As Double
 		Dim PPX1, PPY1, PPX2, PPY2 As Double
 		Dim RawPath As String
 		Dim pageCounter As Long
 		Dim PostIndex As Long
 		Dim FromPage, ToPage As Long
-		Dim Kugiri As String
 		Dim Keta As Long
 		Dim QQ As Long
         Dim PDFName As String
@@ -243,13 +241,6 @@ Partial Friend Class MainForm
 		'末尾が￥かどうかチェック
 		If VB.Right(RawPath, 1) <> "\" Then RawPath = RawPath & "\"
 		
-		Fname = Trim(NameText.Text)
-		Kugiri = Trim(KugiriText.Text)
-		Keta = Val(KetaCombo.Text)
-		sExt = Trim(KakuchoshiText.Text)
-		If VB.Left(sExt, 1) <> "." Then
-			sExt = sExt + "."
-		End If
 		' Only this naming option checks up front that the first and last files exist. Otherwise
 		' missing files are found inside the loop.
 		If NameOption(0).Checked = True Then
@@ -283,7 +274,7 @@ Partial Friend Class MainForm
             Else
                 nRev = 0
             End If
-            ShowBar((nRev), CInt(pageCounter))
+            ShowBar(nRev, CInt(pageCounter))
 
             'ページを取得する
             Err.Clear()

@@ -36,30 +36,22 @@ Partial Friend Class MainForm
     End Sub
 
     ''' <summary>
-    ''' Makes the list pick-only from the keyboard. Only eventArgs.Handled takes effect, because
-    ''' KeyCode and Shift are locals that are never read back. Shift holds the modifier bits moved
-    ''' down: Ctrl+A has KeyData &amp;H20041, and &amp;H20041 \ &amp;H10000 = 2.
+    ''' Makes the list pick-only from the keyboard by marking every key handled.
     ''' </summary>
     Private Sub ColorCompressCombo_KeyDown( _
         ByVal eventSender As System.Object, _
         ByVal eventArgs As System.Windows.Forms.KeyEventArgs _
     ) Handles ColorCompressCombo.KeyDown
-        Dim KeyCode As Short = eventArgs.KeyCode
-        Dim Shift As Short = eventArgs.KeyData \ &H10000
-        KeyCode = 0
         eventArgs.Handled = True
     End Sub
 
     ''' <summary>
-    ''' Discards typed characters so the text can only be one of the list items. KeyAscii is a
-    ''' local, so zeroing it changes nothing by itself.
+    ''' Discards typed characters so the text can only be one of the list items.
     ''' </summary>
     Private Sub ColorCompressCombo_KeyPress( _
         ByVal eventSender As System.Object, _
         ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs _
     ) Handles ColorCompressCombo.KeyPress
-        Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
-        KeyAscii = 0
         eventArgs.Handled = True
     End Sub
 
@@ -70,9 +62,6 @@ Partial Friend Class MainForm
         ByVal eventSender As System.Object, _
         ByVal eventArgs As System.Windows.Forms.KeyEventArgs _
     ) Handles ColorGashitsuCombo.KeyDown
-        Dim KeyCode As Short = eventArgs.KeyCode
-        Dim Shift As Short = eventArgs.KeyData \ &H10000
-        KeyCode = 0
         eventArgs.Handled = True
     End Sub
 
@@ -80,8 +69,6 @@ Partial Friend Class MainForm
         ByVal eventSender As System.Object, _
         ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs _
     ) Handles ColorGashitsuCombo.KeyPress
-        Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
-        KeyAscii = 0
         eventArgs.Handled = True
     End Sub
 
@@ -92,9 +79,6 @@ Partial Friend Class MainForm
         ByVal eventSender As System.Object, _
         ByVal eventArgs As System.Windows.Forms.KeyEventArgs _
     ) Handles ColorSamplingCombo.KeyDown
-        Dim KeyCode As Short = eventArgs.KeyCode
-        Dim Shift As Short = eventArgs.KeyData \ &H10000
-        KeyCode = 0
         eventArgs.Handled = True
     End Sub
 
@@ -102,8 +86,6 @@ Partial Friend Class MainForm
         ByVal eventSender As System.Object, _
         ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs _
     ) Handles ColorSamplingCombo.KeyPress
-        Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
-        KeyAscii = 0
         eventArgs.Handled = True
     End Sub
 
@@ -160,10 +142,6 @@ Partial Friend Class MainForm
         ByVal eventSender As System.Object, _
         ByVal eventArgs As System.Windows.Forms.KeyEventArgs _
     ) Handles DaishiCombo.KeyDown
-        Dim KeyCode As Short = eventArgs.KeyCode
-        Dim Shift As Short = eventArgs.KeyData \ &H10000
-
-        KeyCode = 0
         eventArgs.Handled = True
 
     End Sub
@@ -172,8 +150,6 @@ Partial Friend Class MainForm
         ByVal eventSender As System.Object, _
         ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs _
     ) Handles DaishiCombo.KeyPress
-        Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
-        KeyAscii = 0
         eventArgs.Handled = True
     End Sub
 
@@ -240,9 +216,6 @@ Partial Friend Class MainForm
         ByVal eventArgs As System.Windows.Forms.FormClosingEventArgs _
     ) Handles Me.FormClosing
 
-        ' Cancel is read and written back unchanged, so closing is never cancelled here.
-        Dim Cancel As Boolean = eventArgs.Cancel
-        Dim UnloadMode As System.Windows.Forms.CloseReason = eventArgs.CloseReason
         Dim i As Integer
 
         'ｴﾗｰｼｮﾘ
@@ -349,8 +322,6 @@ Partial Friend Class MainForm
             PrintLine(1, PathText.Items(i - 1).ToString)
         Next i
         FileClose(1)
-
-        eventArgs.Cancel = Cancel
 
     End Sub
 
@@ -487,9 +458,6 @@ Partial Friend Class MainForm
         ByVal eventSender As System.Object, _
         ByVal eventArgs As System.Windows.Forms.KeyEventArgs _
     ) Handles GrayCompressCombo.KeyDown
-        Dim KeyCode As Short = eventArgs.KeyCode
-        Dim Shift As Short = eventArgs.KeyData \ &H10000
-        KeyCode = 0
         eventArgs.Handled = True
     End Sub
 
@@ -497,8 +465,6 @@ Partial Friend Class MainForm
         ByVal eventSender As System.Object, _
         ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs _
     ) Handles GrayCompressCombo.KeyPress
-        Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
-        KeyAscii = 0
         eventArgs.Handled = True
     End Sub
 
@@ -511,9 +477,6 @@ Partial Friend Class MainForm
         ByVal eventSender As System.Object, _
         ByVal eventArgs As System.Windows.Forms.KeyEventArgs _
     ) Handles GraySamplingCombo.KeyDown
-        Dim KeyCode As Short = eventArgs.KeyCode
-        Dim Shift As Short = eventArgs.KeyData \ &H10000
-        KeyCode = 0
         eventArgs.Handled = True
     End Sub
 
@@ -521,8 +484,6 @@ Partial Friend Class MainForm
         ByVal eventSender As System.Object, _
         ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs _
     ) Handles GraySamplingCombo.KeyPress
-        Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
-        KeyAscii = 0
         eventArgs.Handled = True
     End Sub
 
@@ -571,25 +532,12 @@ Partial Friend Class MainForm
 
 
     ''' <summary>
-    ''' KeyDown here does not mark the key handled. The KeyPress handler below is what discards
-    ''' typed characters.
+    ''' Keys are not blocked on KeyDown here. This handler is what discards typed characters.
     ''' </summary>
-    Private Sub KetaCombo_KeyDown( _
-        ByVal eventSender As System.Object, _
-        ByVal eventArgs As System.Windows.Forms.KeyEventArgs _
-    ) Handles KetaCombo.KeyDown
-        Dim KeyCode As Short = eventArgs.KeyCode
-        Dim Shift As Short = eventArgs.KeyData \ &H10000
-        KeyCode = 0
-
-    End Sub
-
     Private Sub KetaCombo_KeyPress( _
         ByVal eventSender As System.Object, _
         ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs _
     ) Handles KetaCombo.KeyPress
-        Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
-        KeyAscii = 0
         eventArgs.Handled = True
     End Sub
 
@@ -615,9 +563,6 @@ Partial Friend Class MainForm
         ByVal eventSender As System.Object, _
         ByVal eventArgs As System.Windows.Forms.KeyEventArgs _
     ) Handles MonoCompressCombo.KeyDown
-        Dim KeyCode As Short = eventArgs.KeyCode
-        Dim Shift As Short = eventArgs.KeyData \ &H10000
-        KeyCode = 0
         eventArgs.Handled = True
     End Sub
 
@@ -625,8 +570,6 @@ Partial Friend Class MainForm
         ByVal eventSender As System.Object, _
         ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs _
     ) Handles MonoCompressCombo.KeyPress
-        Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
-        KeyAscii = 0
         eventArgs.Handled = True
     End Sub
 
@@ -639,9 +582,6 @@ Partial Friend Class MainForm
         ByVal eventSender As System.Object, _
         ByVal eventArgs As System.Windows.Forms.KeyEventArgs _
     ) Handles MonoSamplingCombo.KeyDown
-        Dim KeyCode As Short = eventArgs.KeyCode
-        Dim Shift As Short = eventArgs.KeyData \ &H10000
-        KeyCode = 0
         eventArgs.Handled = True
     End Sub
 
@@ -649,8 +589,6 @@ Partial Friend Class MainForm
         ByVal eventSender As System.Object, _
         ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs _
     ) Handles MonoSamplingCombo.KeyPress
-        Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
-        KeyAscii = 0
         eventArgs.Handled = True
     End Sub
 
@@ -737,9 +675,6 @@ Partial Friend Class MainForm
         ByVal eventSender As System.Object, _
         ByVal eventArgs As System.Windows.Forms.KeyEventArgs _
     ) Handles PDFCropCombo.KeyDown
-        Dim KeyCode As Short = eventArgs.KeyCode
-        Dim Shift As Short = eventArgs.KeyData \ &H10000
-        KeyCode = 0
         eventArgs.Handled = True
     End Sub
 
@@ -747,8 +682,6 @@ Partial Friend Class MainForm
         ByVal eventSender As System.Object, _
         ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs _
     ) Handles PDFCropCombo.KeyPress
-        Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
-        KeyAscii = 0
         eventArgs.Handled = True
     End Sub
 
@@ -774,9 +707,6 @@ Partial Friend Class MainForm
         ByVal eventSender As System.Object, _
         ByVal eventArgs As System.Windows.Forms.KeyEventArgs _
     ) Handles PDFGokanCombo.KeyDown
-        Dim KeyCode As Short = eventArgs.KeyCode
-        Dim Shift As Short = eventArgs.KeyData \ &H10000
-        KeyCode = 0
         eventArgs.Handled = True
     End Sub
 
@@ -784,8 +714,6 @@ Partial Friend Class MainForm
         ByVal eventSender As System.Object, _
         ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs _
     ) Handles PDFGokanCombo.KeyPress
-        Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
-        KeyAscii = 0
         eventArgs.Handled = True
     End Sub
 
@@ -798,9 +726,6 @@ Partial Friend Class MainForm
         ByVal eventSender As System.Object, _
         ByVal eventArgs As System.Windows.Forms.KeyEventArgs _
     ) Handles PDFStdCombo.KeyDown
-        Dim KeyCode As Short = eventArgs.KeyCode
-        Dim Shift As Short = eventArgs.KeyData \ &H10000
-        KeyCode = 0
         eventArgs.Handled = True
     End Sub
 
@@ -808,8 +733,6 @@ Partial Friend Class MainForm
         ByVal eventSender As System.Object, _
         ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs _
     ) Handles PDFStdCombo.KeyPress
-        Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
-        KeyAscii = 0
         eventArgs.Handled = True
     End Sub
 
