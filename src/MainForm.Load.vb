@@ -6,19 +6,19 @@ Partial Friend Class MainForm
     Public Sub ShowBar(ByRef lev As Double, ByRef p As Integer)
         Dim i As Integer
         Dim s As String
-        Dim htmp As Integer
+        Dim Filled As Integer
 
         ' lev is the finished fraction, 0 to 1. The Integer conversion rounds half to even, e.g.
         ' 0.3 gives 5.7, so 6 filled and 13 empty cells; 0.5 gives 9.5, so 10 filled. Above 1 the
         ' bar grows past 19 cells.
-        htmp = lev * 19
+        Filled = lev * 19
 
         s = ""
 
-        For i = 1 To htmp Step 1
+        For i = 1 To Filled Step 1
             s = s & "■"
         Next i
-        For i = htmp + 1 To 19 Step 1
+        For i = Filled + 1 To 19 Step 1
             s = s & "□"
         Next i
 
@@ -354,15 +354,15 @@ FormLoadJMP:
     ''' </summary>
     Public Function GetFileName(ByRef pg As Integer) As String
         Dim i As Integer
-        Dim Ket As Integer
+        Dim Keta As Integer
 
-        Dim A1 As String
-        Dim A2 As String
-        Dim tmp As String
+        Dim FileName As String
+        Dim Ext As String
+        Dim DigitFormat As String
         Dim kugiri As String
         Dim PathTXT As String
 
-        tmp = ""
+        DigitFormat = ""
 
         PathTXT = Trim(PathText.Text)
 
@@ -371,20 +371,20 @@ FormLoadJMP:
             PathTXT = PathTXT & "\"
         End If
 
-        A2 = Trim(KakuchoshiText.Text)
+        Ext = Trim(KakuchoshiText.Text)
 
         If NameOption(0).Checked = True Then
 
-            A1 = Trim(NameText.Text)
+            FileName = Trim(NameText.Text)
 
             kugiri = Trim(KugiriText.Text)
 
-            Ket = Val(KetaCombo.Text)
+            Keta = Val(KetaCombo.Text)
 
             ' The dot is added only for the pattern branch; the search below uses the extension as
             ' typed.
-            If Strings.Left(A2, 1) <> "." Then
-                A2 = "." & A2
+            If Strings.Left(Ext, 1) <> "." Then
+                Ext = "." & Ext
             End If
 
 
@@ -392,41 +392,41 @@ FormLoadJMP:
 
                 ' A single PDF holds every page, so pg does not change the name; ".pdf" is
                 ' appended unless the name already ends with it, in any case.
-                GetFileName = PathTXT & A1
+                GetFileName = PathTXT & FileName
                 If LCase(Strings.Right(GetFileName, 4)) <> ".pdf" Then
                     GetFileName = GetFileName & ".pdf"
                 End If
             Else
 
-                For i = 1 To Ket Step 1
-                    tmp = tmp & "0"
+                For i = 1 To Keta Step 1
+                    DigitFormat = DigitFormat & "0"
                 Next i
                 ' Each digit in KetaCombo adds one zero to the format, e.g. name "scan", separator
                 ' "_ページ_", 3 digits, pg 7, ".tif" gives "scan_ページ_007.tif". With 0 digits the
                 ' format is empty and the page number is not padded.
-                GetFileName = PathTXT & A1 & kugiri & pg.ToString(tmp) & A2
+                GetFileName = PathTXT & FileName & kugiri & pg.ToString(DigitFormat) & Ext
             End If
         Else
             'ページナンバーを元にしてファイル名を導く
             If TypesOption(0).Checked = True Then
-                A1 = Dir(PathTXT & "*.pdf", FileAttribute.Normal)
+                FileName = Dir(PathTXT & "*.pdf", FileAttribute.Normal)
             Else
-                A1 = Dir(PathTXT & "*" & A2, FileAttribute.Normal)
+                FileName = Dir(PathTXT & "*" & Ext, FileAttribute.Normal)
             End If
             GoTo Loop1CK
 
 Loop1SM:
-            If A1 = "" Then GoTo Loop1EX
-            A1 = Dir()
+            If FileName = "" Then GoTo Loop1EX
+            FileName = Dir()
 Loop1CK:
             ' Dir() continues the pattern from the last Dir call with arguments, so no other Dir
             ' call may run inside this loop. Files come in file system order and the first name
             ' whose leading number equals pg wins, e.g. "012scan.tif" matches pg 12. When the
-            ' listing runs out, A1 is "" and only the folder path is returned.
-            If Val(ReplaceSpace(Trim(A1), "X")) <> pg Then GoTo Loop1SM
+            ' listing runs out, FileName is "" and only the folder path is returned.
+            If Val(ReplaceSpace(Trim(FileName), "X")) <> pg Then GoTo Loop1SM
 Loop1EX:
 
-            GetFileName = PathTXT & A1
+            GetFileName = PathTXT & FileName
         End If
     End Function
 

@@ -16,7 +16,7 @@ Partial Friend Class MainForm
         Dim Document As InDesign.Document
         Dim Page As InDesign.Page
 		Dim Fname As String
-		Dim nRev As Double
+		Dim Progress As Double
 		Dim nStep As Double
 		Dim ToukaWidth, ToukaHeight, ToukaBleed As Double
 		Dim PPX1, PPY1, PPX2, PPY2 As Double
@@ -27,10 +27,10 @@ Partial Friend Class MainForm
 		Dim Keta As Long
 		Dim QQ As Long
         Dim PDFName As String
-        Dim TrimFromX As Double = 0
-        Dim TrimFromY As Double = 0
-        Dim TrimToX As Double = 0
-        Dim TrimToY As Double = 0
+        Dim TrimLeft As Double = 0
+        Dim TrimBottom As Double = 0
+        Dim TrimRight As Double = 0
+        Dim TrimTop As Double = 0
         Dim DuplicateX As Double = 0
         Dim DuplicateY As Double = 0
         Dim RotAngle1, RotAngle2 As Double
@@ -230,10 +230,10 @@ Partial Friend Class MainForm
         RotAngle2 = Val(RotText2.Text)  '角度
 		
 		'トリミング設定
-		TrimFromX = Val(TLText.Text)
-		TrimToX = Val(TRText.Text)
-		TrimToY = Val(TUText.Text)
-		TrimFromY = Val(TDText.Text)
+		TrimLeft = Val(TLText.Text)
+		TrimRight = Val(TRText.Text)
+		TrimTop = Val(TUText.Text)
+		TrimBottom = Val(TDText.Text)
 		
 		'パス
 		RawPath = Trim(PathText.Text)
@@ -270,11 +270,11 @@ Partial Friend Class MainForm
                 ' Progress fraction from 0 to 1 in either direction. From 3 to 7 at page 5 gives
                 ' (5-3)/(7-3) = 0.5. From 7 to 3 at page 5 gives (5-7)/(3-7) = 0.5. Equal bounds
                 ' take the Else branch, which avoids dividing by zero.
-                nRev = (pageCounter - FromPage) / (ToPage - FromPage)
+                Progress = (pageCounter - FromPage) / (ToPage - FromPage)
             Else
-                nRev = 0
+                Progress = 0
             End If
-            ShowBar(nRev, CInt(pageCounter))
+            ShowBar(Progress, CInt(pageCounter))
 
             'ページを取得する
             Err.Clear()
@@ -296,10 +296,10 @@ Partial Friend Class MainForm
             End If
 
             'ファイルが存在すれば貼り込む
-            Dim haritsuk As String = GetFileName(CInt(pageCounter))
+            Dim PlaceFile As String = GetFileName(CInt(pageCounter))
             ' A missing file aborts the run unless IgnoreNoPageCheck is ticked. If ticked, the
             ' document page is left empty but still kept.
-            If FileExist(haritsuk) = True Then
+            If FileExist(PlaceFile) = True Then
                 Err.Clear()
                 'PDFの配置設定
                 idApplication.PDFPlacePreferences.PageNumber = pageCounter
@@ -322,12 +322,12 @@ Partial Friend Class MainForm
                 If pageCounter Mod 2 = 1 Then
                     ' The position is passed as {x, y} strings for the top-left corner of the
                     ' placed item.
-                    Page.Place(haritsuk, New Object() {PPX1.ToString, PPY1.ToString})
+                    Page.Place(PlaceFile, New Object() {PPX1.ToString, PPY1.ToString})
                 Else
-                    Page.Place(haritsuk, New Object() {PPX2.ToString, PPY2.ToString})
+                    Page.Place(PlaceFile, New Object() {PPX2.ToString, PPY2.ToString})
                 End If
                 If Err.Number <> 0 Then
-                    MsgBox(Format(pageCounter, "") & "ページ目(" & haritsuk & ")が貼り込めません。", MsgBoxStyle.Exclamation, "エラー")
+                    MsgBox(Format(pageCounter, "") & "ページ目(" & PlaceFile & ")が貼り込めません。", MsgBoxStyle.Exclamation, "エラー")
                     BarLabel.Visible = False
                     BarLabel2.Visible = False
                     Exit Sub
@@ -340,10 +340,10 @@ Partial Friend Class MainForm
                             ' size. With PPX1=10, PPY1=20, width 210, height 297 and all trims 5,
                             ' the result is top 25, left 15, bottom 312, right 215. TUText trims
                             ' the top and TDText trims the bottom.
-                            BoundLeft = PPX1 + TrimFromX
-                            BoundTop = PPY1 + TrimToY
-                            BoundRight = PPX1 + ToukaWidth - TrimToX
-                            BoundBottom = PPY1 + ToukaHeight - TrimFromY
+                            BoundLeft = PPX1 + TrimLeft
+                            BoundTop = PPY1 + TrimTop
+                            BoundRight = PPX1 + ToukaWidth - TrimRight
+                            BoundBottom = PPY1 + ToukaHeight - TrimBottom
                             ' VisibleBounds takes the order top, left, bottom, right. Trimming,
                             ' rotation and duplication all act on item 1 of the page's items.
                             Page.PageItems.Item(1).VisibleBounds = New Object() {Format(BoundTop, ""), Format(BoundLeft, ""), Format(BoundBottom, ""), Format(BoundRight, "")}
@@ -357,10 +357,10 @@ Partial Friend Class MainForm
                     Else
                         '偶数
                         If TrimCheck.CheckState = System.Windows.Forms.CheckState.Checked Then
-                            BoundLeft = PPX2 + TrimFromX
-                            BoundTop = PPY2 + TrimToY
-                            BoundRight = PPX2 + ToukaWidth - TrimToX
-                            BoundBottom = PPY2 + ToukaHeight - TrimFromY
+                            BoundLeft = PPX2 + TrimLeft
+                            BoundTop = PPY2 + TrimTop
+                            BoundRight = PPX2 + ToukaWidth - TrimRight
+                            BoundBottom = PPY2 + ToukaHeight - TrimBottom
                             Page.PageItems.Item(1).VisibleBounds = New Object() {Format(BoundTop, ""), Format(BoundLeft, ""), Format(BoundBottom, ""), Format(BoundRight, "")}
                         End If
                         '回転
@@ -380,7 +380,7 @@ Partial Friend Class MainForm
             Else
                 ' The progress labels are hidden on every exit taken after they were shown.
                 If IgnoreNoPageCheck.CheckState = System.Windows.Forms.CheckState.Unchecked Then
-                    MsgBox(pageCounter.ToString & "番目のページ(" & haritsuk & ")が見つかりません。", MsgBoxStyle.Exclamation, "エラー")
+                    MsgBox(pageCounter.ToString & "番目のページ(" & PlaceFile & ")が見つかりません。", MsgBoxStyle.Exclamation, "エラー")
                     BarLabel.Visible = False
                     BarLabel2.Visible = False
                     Exit Sub
