@@ -1,7 +1,5 @@
 Option Strict Off
 Option Explicit On
-Imports VB = Microsoft.VisualBasic
-
 Partial Friend Class MainForm
 	Inherits System.Windows.Forms.Form
 

@@ -1,7 +1,5 @@
 Option Strict Off
 Option Explicit On
-Imports VB = Microsoft.VisualBasic
-Imports System.IO
 Module MainModule
     
     Public Const Ver As String = "1.67"
