@@ -695,7 +695,7 @@ Partial Friend Class MainForm
             End If
             'PDF書き出し
             Err.Clear()
-            idApplication.ActiveDocument.Export(InDesign.idExportFormat.idPDFType, CStr(Fname))
+            idApplication.ActiveDocument.Export(InDesign.idExportFormat.idPDFType, Fname)
             If Err.Number <> 0 Then
                 MsgBox("PDF(" & Fname & ")が書き出せません。", MsgBoxStyle.Exclamation, "PDFエラー")
             End If
